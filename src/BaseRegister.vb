@@ -26,6 +26,13 @@ Public MustInherit Class BaseRegister(Of T As DataRow)
         RaiseEvent DataReady(sender, e)
     End Sub
 
+    ''' <summary>
+    ''' Builds the register's read transactions from device 0; InfoRegister, ReceiveRegister and
+    ''' SendRegister override it.
+    ''' </summary>
+    Protected Overridable Sub GetReadTransaction()
+    End Sub
+
     Public Sub InitModbus(NewModbusScheduler As ModbusScheduler.ModbusScheduler) Implements IRegister.InitModbus
         Me._ModbusScheduler = NewModbusScheduler
     End Sub

@@ -1,10 +1,31 @@
 Partial Public Class dtsPelsaFen
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
     Partial Public Class OrgByteRow
         Inherits Global.System.Data.DataRow
         
         Private tableOrgByte As OrgByteDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableOrgByte = CType(Me.Table,OrgByteDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OrgByteID() As Integer
+            Get
+                Return CType(Me(Me.tableOrgByte.OrgByteIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableOrgByte.OrgByteIDColumn) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -583,6 +604,1029 @@ Partial Public Class dtsPelsaFen
             Return Me.IsNull(Me.tableSimulSensor.NumberOfBytesColumn)
         End Function
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNumberOfBytesNull()
+            Me(Me.tableSimulSensor.NumberOfBytesColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTelCountAllNull() As Boolean
+            Return Me.IsNull(Me.tableSimulSensor.TelCountAllColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTelCountAllNull()
+            Me(Me.tableSimulSensor.TelCountAllColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTelCountTrigNull() As Boolean
+            Return Me.IsNull(Me.tableSimulSensor.TelCountTrigColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTelCountTrigNull()
+            Me(Me.tableSimulSensor.TelCountTrigColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsButtonCheckedNull() As Boolean
+            Return Me.IsNull(Me.tableSimulSensor.ButtonCheckedColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetButtonCheckedNull()
+            Me(Me.tableSimulSensor.ButtonCheckedColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GetMapDeviceValueRows() As MapDeviceValueRow()
+            If (Me.Table.ChildRelations("FK_SimulSensor_MapDeviceValue") Is Nothing) Then
+                Return New MapDeviceValueRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_SimulSensor_MapDeviceValue")),MapDeviceValueRow())
+            End If
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GetSendChannelRows() As SendChannelRow()
+            If (Me.Table.ChildRelations("FK_SimulSensor_SendChannel") Is Nothing) Then
+                Return New SendChannelRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_SimulSensor_SendChannel")),SendChannelRow())
+            End If
+        End Function
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class TransceiverRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableTransceiver As TransceiverDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableTransceiver = CType(Me.Table,TransceiverDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TransceiverID() As Integer
+            Get
+                Return CType(Me(Me.tableTransceiver.TransceiverIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableTransceiver.TransceiverIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ProfileID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.ProfileIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte ProfileID in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.ProfileIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NewProfile() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.NewProfileColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte NewProfile in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.NewProfileColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ManuID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.ManuIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte ManuID in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.ManuIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ManuDisplay() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.ManuDisplayColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte ManuDisplay in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.ManuDisplayColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property EnoceanID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.EnoceanIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte EnoceanID in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.EnoceanIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ReceivingTime() As UShort
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.ReceivingTimeColumn),UShort)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte ReceivingTime in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.ReceivingTimeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RSSIPegel() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.RSSIPegelColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte RSSIPegel in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.RSSIPegelColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NumberTelegramm() As UShort
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.NumberTelegrammColumn),UShort)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte NumberTelegramm in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.NumberTelegrammColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SetPosition() As UShort
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.SetPositionColumn),UShort)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte SetPosition in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.SetPositionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ServiceFlagsID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.ServiceFlagsIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte ServiceFlagsID in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.ServiceFlagsIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Temperature() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.TemperatureColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Temperature in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.TemperatureColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TempDisplay() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.TempDisplayColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte TempDisplay in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.TempDisplayColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property BatteryStatusID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.BatteryStatusIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte BatteryStatusID in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.BatteryStatusIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property WindowStatusID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.WindowStatusIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte WindowStatusID in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.WindowStatusIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ErrorStatusID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableTransceiver.ErrorStatusIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte ErrorStatusID in Tabelle Transceiver ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTransceiver.ErrorStatusIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ServiceFlagsRow() As ServiceFlagsRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_ServiceFlags_Transceiver")),ServiceFlagsRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_ServiceFlags_Transceiver"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ProfileRow() As ProfileRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_Profile_Transceiver")),ProfileRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_Profile_Transceiver"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ManufacturerRow() As ManufacturerRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_Manufacturer_Transceiver")),ManufacturerRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_Manufacturer_Transceiver"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property BatteryStatusRow() As BatteryStatusRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_BatteryStatus_Transceiver")),BatteryStatusRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_BatteryStatus_Transceiver"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property WindowStatusRow() As WindowStatusRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_WindowStatus_Transceiver")),WindowStatusRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_WindowStatus_Transceiver"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ErrorStatusRow() As ErrorStatusRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_ErrorStatus_Transceiver")),ErrorStatusRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_ErrorStatus_Transceiver"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsProfileIDNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.ProfileIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetProfileIDNull()
+            Me(Me.tableTransceiver.ProfileIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNewProfileNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.NewProfileColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNewProfileNull()
+            Me(Me.tableTransceiver.NewProfileColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsManuIDNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.ManuIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetManuIDNull()
+            Me(Me.tableTransceiver.ManuIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsManuDisplayNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.ManuDisplayColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetManuDisplayNull()
+            Me(Me.tableTransceiver.ManuDisplayColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsEnoceanIDNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.EnoceanIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEnoceanIDNull()
+            Me(Me.tableTransceiver.EnoceanIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsReceivingTimeNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.ReceivingTimeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetReceivingTimeNull()
+            Me(Me.tableTransceiver.ReceivingTimeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRSSIPegelNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.RSSIPegelColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRSSIPegelNull()
+            Me(Me.tableTransceiver.RSSIPegelColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNumberTelegrammNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.NumberTelegrammColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNumberTelegrammNull()
+            Me(Me.tableTransceiver.NumberTelegrammColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSetPositionNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.SetPositionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSetPositionNull()
+            Me(Me.tableTransceiver.SetPositionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsServiceFlagsIDNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.ServiceFlagsIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetServiceFlagsIDNull()
+            Me(Me.tableTransceiver.ServiceFlagsIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTemperatureNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.TemperatureColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTemperatureNull()
+            Me(Me.tableTransceiver.TemperatureColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTempDisplayNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.TempDisplayColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTempDisplayNull()
+            Me(Me.tableTransceiver.TempDisplayColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsBatteryStatusIDNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.BatteryStatusIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetBatteryStatusIDNull()
+            Me(Me.tableTransceiver.BatteryStatusIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWindowStatusIDNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.WindowStatusIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWindowStatusIDNull()
+            Me(Me.tableTransceiver.WindowStatusIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsErrorStatusIDNull() As Boolean
+            Return Me.IsNull(Me.tableTransceiver.ErrorStatusIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetErrorStatusIDNull()
+            Me(Me.tableTransceiver.ErrorStatusIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GetMapDeviceValueRows() As MapDeviceValueRow()
+            If (Me.Table.ChildRelations("FK_Transceiver_MapDeviceValue") Is Nothing) Then
+                Return New MapDeviceValueRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_Transceiver_MapDeviceValue")),MapDeviceValueRow())
+            End If
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GetActuatorChannelRows() As ActuatorChannelRow()
+            If (Me.Table.ChildRelations("FK_Transceiver_ActuatorChannel") Is Nothing) Then
+                Return New ActuatorChannelRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_Transceiver_ActuatorChannel")),ActuatorChannelRow())
+            End If
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class SendChannelRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableSendChannel As SendChannelDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableSendChannel = CType(Me.Table,SendChannelDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SendChanID() As Integer
+            Get
+                Return CType(Me(Me.tableSendChannel.SendChanIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSendChannel.SendChanIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ChanID() As Integer
+            Get
+                Return CType(Me(Me.tableSendChannel.ChanIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSendChannel.ChanIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SimulSensorID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableSendChannel.SimulSensorIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte SimulSensorID in Tabelle SendChannel ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSendChannel.SimulSensorIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RecChannelToLRN() As UShort
+            Get
+                Try 
+                    Return CType(Me(Me.tableSendChannel.RecChannelToLRNColumn),UShort)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte RecChannelToLRN in Tabelle SendChannel ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSendChannel.RecChannelToLRNColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Logging() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableSendChannel.LoggingColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Logging in Tabelle SendChannel ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSendChannel.LoggingColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property IsConfSend() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableSendChannel.IsConfSendColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte IsConfSend in Tabelle SendChannel ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSendChannel.IsConfSendColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property HasSmartAck() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableSendChannel.HasSmartAckColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte HasSmartAck in Tabelle SendChannel ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSendChannel.HasSmartAckColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SimulSensorRow() As SimulSensorRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_SimulSensor_SendChannel")),SimulSensorRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_SimulSensor_SendChannel"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSimulSensorIDNull() As Boolean
+            Return Me.IsNull(Me.tableSendChannel.SimulSensorIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSimulSensorIDNull()
+            Me(Me.tableSendChannel.SimulSensorIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRecChannelToLRNNull() As Boolean
+            Return Me.IsNull(Me.tableSendChannel.RecChannelToLRNColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRecChannelToLRNNull()
+            Me(Me.tableSendChannel.RecChannelToLRNColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLoggingNull() As Boolean
+            Return Me.IsNull(Me.tableSendChannel.LoggingColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLoggingNull()
+            Me(Me.tableSendChannel.LoggingColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsIsConfSendNull() As Boolean
+            Return Me.IsNull(Me.tableSendChannel.IsConfSendColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetIsConfSendNull()
+            Me(Me.tableSendChannel.IsConfSendColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasSmartAckNull() As Boolean
+            Return Me.IsNull(Me.tableSendChannel.HasSmartAckColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasSmartAckNull()
+            Me(Me.tableSendChannel.HasSmartAckColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class ActuatorChannelRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableActuatorChannel As ActuatorChannelDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableActuatorChannel = CType(Me.Table,ActuatorChannelDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ActuatorChanID() As Integer
+            Get
+                Return CType(Me(Me.tableActuatorChannel.ActuatorChanIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableActuatorChannel.ActuatorChanIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ChanID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableActuatorChannel.ChanIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte ChanID in Tabelle ActuatorChannel ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableActuatorChannel.ChanIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TransceiverID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableActuatorChannel.TransceiverIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte TransceiverID in Tabelle ActuatorChannel ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableActuatorChannel.TransceiverIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Logging() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableActuatorChannel.LoggingColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Logging in Tabelle ActuatorChannel ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableActuatorChannel.LoggingColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property IsTeachedIn() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableActuatorChannel.IsTeachedInColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte IsTeachedIn in Tabelle ActuatorChannel ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableActuatorChannel.IsTeachedInColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TransceiverRow() As TransceiverRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_Transceiver_ActuatorChannel")),TransceiverRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_Transceiver_ActuatorChannel"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsChanIDNull() As Boolean
+            Return Me.IsNull(Me.tableActuatorChannel.ChanIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetChanIDNull()
+            Me(Me.tableActuatorChannel.ChanIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTransceiverIDNull() As Boolean
+            Return Me.IsNull(Me.tableActuatorChannel.TransceiverIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTransceiverIDNull()
+            Me(Me.tableActuatorChannel.TransceiverIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLoggingNull() As Boolean
+            Return Me.IsNull(Me.tableActuatorChannel.LoggingColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLoggingNull()
+            Me(Me.tableActuatorChannel.LoggingColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsIsTeachedInNull() As Boolean
+            Return Me.IsNull(Me.tableActuatorChannel.IsTeachedInColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetIsTeachedInNull()
+            Me(Me.tableActuatorChannel.IsTeachedInColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class MapValFuncRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableMapValFunc As MapValFuncDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableMapValFunc = CType(Me.Table,MapValFuncDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MapValFuncID() As Integer
+            Get
+                Return CType(Me(Me.tableMapValFunc.MapValFuncIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableMapValFunc.MapValFuncIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property EnumFuncID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMapValFunc.EnumFuncIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte EnumFuncID in Tabelle MapValFunc ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMapValFunc.EnumFuncIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LinFuncID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMapValFunc.LinFuncIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte LinFuncID in Tabelle MapValFunc ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMapValFunc.LinFuncIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property EnumFuncRow() As EnumFuncRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_EnumFunc_MapValFunc")),EnumFuncRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_EnumFunc_MapValFunc"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LinFuncRow() As LinFuncRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_LinFunc_MapValFunc")),LinFuncRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_LinFunc_MapValFunc"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsEnumFuncIDNull() As Boolean
+            Return Me.IsNull(Me.tableMapValFunc.EnumFuncIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEnumFuncIDNull()
+            Me(Me.tableMapValFunc.EnumFuncIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLinFuncIDNull() As Boolean
+            Return Me.IsNull(Me.tableMapValFunc.LinFuncIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLinFuncIDNull()
+            Me(Me.tableMapValFunc.LinFuncIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function GetValueRows() As ValueRow()
+            If (Me.Table.ChildRelations("FK_MapValFunc_Value") Is Nothing) Then
+                Return New ValueRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_MapValFunc_Value")),ValueRow())
+            End If
+        End Function
     End Class
     
 End Class

@@ -25,7 +25,7 @@ Public Class frmData
             Dim lbl As New Label
             ' Labels count down, so number = 4 reads DB3, DB2, DB1, DB0 from left to right.
             lbl.Text = "DB" + (number - 1 - i).ToString
-            lbl.Size = New Size(45, 13)
+            lbl.Size = New Size(45, 17)
             lbl.Location = New Point(37 + 45 * i, 25)
             Dim nud As New NumericUpDown
             nud.Size = New Size(40, 21)
@@ -40,7 +40,7 @@ Public Class frmData
         Next
 
         ' With number = 4, the width is Max(262, 294) + 10 = 304.
-        Me.Size = New Size(Max(37 + 45 * (number + 1), 294) + 10, 199)
+        Me.Size = New Size(Math.Max(37 + 45 * (number + 1), 294) + 10, 199)
     End Sub
 
     

@@ -350,6 +350,21 @@ Namespace Register
             Learn()
         End Sub
 
+        ''' <summary>
+        ''' The data bytes of a telegram with one of the org bytes whose data sit one per register:
+        ''' F6 (RPS) and D5 (1BS) carry one, A5 (4BS) four; any other org byte gives 0.
+        ''' </summary>
+        Private Shared Function GetNmbOfBytes(ByVal org As String) As UInt16
+            Select Case org
+                Case "F6", "D5"
+                    Return 1
+                Case "A5"
+                    Return 4
+                Case Else
+                    Return 0
+            End Select
+        End Function
+
         Private Sub CheckSmartResult(ByVal t As ModbusScheduler.Transaction)
             RaiseEvent LearnReady(Me, New LearnArgs(CType(t.RecBuffer(0), TEACHIN_RESULT)))
         End Sub

@@ -196,6 +196,7 @@ Namespace Register
                 ' packed two per register with the low byte first: 11,22,33,44 gives 2211 and
                 ' 4433.
                 Case Else
+                    ReDim Preserve Data_mb(3 + (Data.Count + 1) \ 2)
                     Data_mb(3) = Data.Count
 
                     ' Put two values into each array element
