@@ -28,6 +28,7 @@ Partial Public Class frmMain : Inherits System.Windows.Forms.Form
     Private WithEvents lstLogData As New EventQueue(Of Data.LogData)(10, oLock)
 
     Dim IsUpdate As Boolean = False
+    Dim IsInit As Boolean = False
     Dim lstRecChnData As New List(Of Data.ReceiveChannelData)
     Dim lstSendChnData As New List(Of Data.SendChannelData)
     Dim lstActChnData As New List(Of Data.ActChannelData)
@@ -106,10 +107,9 @@ Partial Public Class frmMain : Inherits System.Windows.Forms.Form
 
         CreateChan()
 
-        ' Picks the first profile row whose Parameter is Nothing, blank after trimming, or equal
-        ' to its trimmed ID. For example, Parameter " P1 " with ID "P1" matches.
+        ' Picks the first profile row whose org byte has no data bytes: the empty profile.
         ' ElementAtOrDefault leaves this Nothing when no row matches.
-        Me.rwProfileEmpty = Me.DtsPelsaFen.Profile.Where(Function(rw) Not (Not rw.Parameter Is Nothing AndAlso rw.Parameter.Trim IsNot String.Empty AndAlso rw.Parameter.Trim <> rw.ID.Trim)).ElementAtOrDefault(0)
+        Me.rwProfileEmpty = Me.DtsPelsaFen.Profile.Where(Function(rw) rw.OrgByteRow.NumberOfDB = 0).ElementAtOrDefault(0)
 
         Value = New Values(DtsPelsaFen, lstRecChnData, lstSendChnData, dictucSend)
 

@@ -64,6 +64,7 @@ Partial Class frmMain
     Friend WithEvents pbModbus As System.Windows.Forms.PictureBox
     Friend WithEvents pbRALMEFEN As System.Windows.Forms.PictureBox
     Friend WithEvents pbEnOcean As System.Windows.Forms.PictureBox
+    Friend WithEvents pbSTC As System.Windows.Forms.PictureBox
     Friend WithEvents TelCountTextBox As System.Windows.Forms.TextBox
     Friend WithEvents btShowAll As System.Windows.Forms.Button
     Friend WithEvents btShowAllAct As System.Windows.Forms.Button

@@ -449,13 +449,13 @@ Partial Public Class frmMain
                     Case TEACHIN_STATUS.MANUAL
                         rwChan.TransceiverRow.EnoceanID = frm.EnOceanID
                         Dim rwManu As dtsPelsaFen.ManufacturerRow
-                        ' This needs at least one non-gateway manufacturer with this name; the
+                        ' This needs at least one manufacturer with this title; the
                         ' indexer throws on an empty result.
-                        rwManu = DtsPelsaFen.Manufacturer.Where(Function(x) x.Manufacturer = "EnOcean" And x.Gateway = False)(0)
+                        rwManu = DtsPelsaFen.Manufacturer.Where(Function(x) x.ManuTitle = "EnOcean")(0)
                         rwChan.TransceiverRow.ManufacturerRow = rwManu
                         Dim rwProfile As dtsPelsaFen.ProfileRow
-                        ' It also needs a profile row named "NA".
-                        rwProfile = DtsPelsaFen.Profile.Where(Function(x) x.Profile = "NA")(0)
+                        ' It also needs a profile row with the type title "NA".
+                        rwProfile = DtsPelsaFen.Profile.Where(Function(x) x.TypeByteTitle = "NA")(0)
                         AddTrans(rwChan, rwProfile, False)
                         If IsOpen Then
                             btTeachInAct.Enabled = True
@@ -522,7 +522,7 @@ Partial Public Class frmMain
                     Dim rwMapPrFu As dtsPelsaFen.MapProfFuncRow
                     For Each rwMapPrFu In rwMapPrFuArr
                         Dim commSensor As IEnumerable(Of String)
-                        commSensor = rwMapPrFu.GetMapProfFuncCommRows().Select(Function(x) x.Communicator)
+                        commSensor = rwMapPrFu.GetMapProfFuncCommRows().Select(Function(x) x.ProfileCommandRow.CommandTitle)
                         lstComm.AddRange(commSensor)
                     Next
 

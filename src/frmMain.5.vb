@@ -229,6 +229,14 @@ Partial Public Class frmMain
 
   End Sub
 
+  '** Runs the transaction's result on the UI thread
+
+  Private Sub HandleData(ByVal sender As Object, ByVal t As ModbusScheduler.Transaction)
+
+    t.callbackResult.Invoke(t)
+
+  End Sub
+
   '** New profile
 
   Private Sub NewProfile(ByVal sender As Object, ByVal e As DataArgs)
@@ -248,7 +256,7 @@ Partial Public Class frmMain
     If Not e.prof.Empty Then
 
       ' A profile matches only when function block, organisation byte and type all agree.
-      Dim rwProf() As dtsPelsaFen.ProfileRow = dtsPelsaFen.Profile.Where(Function(dr As dtsPelsaFen.ProfileRow) dr.FuncByteRow.OrgByteRow.Functionblock = e.prof.Func And dr.FuncByteRow.OrgByteRow.OrganisationByte = e.prof.Org And dr.Type = e.prof.Type).ToArray
+      Dim rwProf() As dtsPelsaFen.ProfileRow = dtsPelsaFen.Profile.Where(Function(dr As dtsPelsaFen.ProfileRow) dr.FuncByteRow.FuncByteValue = e.prof.Func And dr.OrgByteRow.OrgByteValue = e.prof.Org And dr.TypeByteValue = e.prof.Type).ToArray
       If rwProf.Count > 0 Then
 
         AddSensor(rwChan, rwProf(0), False, False)
@@ -256,7 +264,7 @@ Partial Public Class frmMain
       Else
 
         Dim lstOrgByte As IEnumerable(Of dtsPelsaFen.OrgByteRow) = dtsPelsaFen.OrgByte.Where(Function(dr As dtsPelsaFen.OrgByteRow) _
-                                                         dr.Functionblock = e.prof.Func AndAlso dr.OrganisationByte = e.prof.Org)
+                                                         dr.OrgByteValue = e.prof.Org)
         ' Fallback for NumberOfDB when no org byte row exists for this profile.
         Dim shrDataBytes As UShort = 14
         Dim shrNumDB As UShort = If(lstOrgByte.Count > 0, lstOrgByte(0).NumberOfDB, shrDataBytes)
@@ -276,7 +284,7 @@ Partial Public Class frmMain
         End If
 
         Dim lstFunkcBytes As IEnumerable(Of dtsPelsaFen.FuncByteRow) = dtsPelsaFen.FuncByte.Where(Function(dr As dtsPelsaFen.FuncByteRow) _
-                                                                                   dr.Functionblock = e.prof.Func And dr.OrgByteRow.OrganisationByte = e.prof.Org)
+                                                                                   dr.FuncByteValue = e.prof.Func And dr.OrgByteRow.OrgByteValue = e.prof.Org)
 
         Dim rwFunktBytes As dtsPelsaFen.FuncByteRow
         If lstFunkcBytes.Count > 0 Then
@@ -333,7 +341,7 @@ Partial Public Class frmMain
 
     If Not e.prof.Empty Then
 
-      Dim rwProf() As dtsPelsaFen.ProfileRow = dtsPelsaFen.Profile.Where(Function(dr As dtsPelsaFen.ProfileRow) dr.FuncByteRow.OrgByteRow.Functionblock = e.prof.Func And dr.FuncByteRow.OrgByteRow.OrganisationByte = e.prof.Org And dr.Type = e.prof.Type).ToArray
+      Dim rwProf() As dtsPelsaFen.ProfileRow = dtsPelsaFen.Profile.Where(Function(dr As dtsPelsaFen.ProfileRow) dr.FuncByteRow.FuncByteValue = e.prof.Func And dr.OrgByteRow.OrgByteValue = e.prof.Org And dr.TypeByteValue = e.prof.Type).ToArray
       If rwProf.Count > 0 Then
 
         AddTrans(rwChan, rwProf(0), False)
@@ -343,12 +351,12 @@ Partial Public Class frmMain
         ' Unlike the sensor path, new org byte and function byte rows are added here even when
         ' matching ones exist.
         Dim lstOrgByte() As UShort = dtsPelsaFen.OrgByte.Where(Function(dr As dtsPelsaFen.OrgByteRow) _
-                                                         dr.Functionblock = e.prof.Func AndAlso dr.OrganisationByte = e.prof.Org).Select(Function(dr As dtsPelsaFen.OrgByteRow) dr.NumberOfDB).ToArray
+                                                         dr.OrgByteValue = e.prof.Org).Select(Function(dr As dtsPelsaFen.OrgByteRow) dr.NumberOfDB).ToArray
         Dim shrDataBytes As UShort = 14
         Dim shrNumDB As UShort = If(lstOrgByte.Count > 0, lstOrgByte(0), shrDataBytes)
 
         Dim blnLearn() As Boolean = dtsPelsaFen.OrgByte.Where(Function(dr As dtsPelsaFen.OrgByteRow) _
-                                                               dr.Functionblock = e.prof.Func AndAlso dr.OrganisationByte = e.prof.Org).Select(Function(dr As dtsPelsaFen.OrgByteRow) dr.Learn).ToArray
+                                                               dr.OrgByteValue = e.prof.Org).Select(Function(dr As dtsPelsaFen.OrgByteRow) dr.Learn).ToArray
         Dim blnLearnNo As Boolean = If(blnLearn.Count > 0, blnLearn(0), False)
 
         Dim rwOrgByte As dtsPelsaFen.OrgByteRow = dtsPelsaFen.OrgByte.AddOrgByteRow(e.prof.Org, "", shrNumDB, blnLearnNo)
@@ -412,7 +420,7 @@ Partial Public Class frmMain
 
   Private Sub HandleRecDataReady(ByVal e As DataArgs)
 
-    Dim rwChan As dtsPelsaFen.ReceiveChannelRow = dtsPelsaFen.ReceiveChannel.Where(Function(dr As dtsPelsaFen.ReceiveChannelRow) dr.SensorValue = e.Value)(0)
+    Dim rwChan As dtsPelsaFen.ReceiveChannelRow = dtsPelsaFen.ReceiveChannel.Where(Function(dr As dtsPelsaFen.ReceiveChannelRow) dr.ChanID = e.ChanID)(0)
     Dim rwAct As dtsPelsaFen.ReceiveChannelRow = ReceiveChannelBindingSource.At(Of dtsPelsaFen.ReceiveChannelRow)()
 
     If rwAct.ChanID = e.ChanID Then
@@ -483,7 +491,7 @@ Partial Public Class frmMain
 
   Private Sub HandleActDataReady(ByVal e As DataArgs)
 
-    Dim rwChan As dtsPelsaFen.ActuatorChannelRow = dtsPelsaFen.ActuatorChannel.Where(Function(dr As dtsPelsaFen.ActuatorChannelRow) dr.SensorValue = e.Value)(0)
+    Dim rwChan As dtsPelsaFen.ActuatorChannelRow = dtsPelsaFen.ActuatorChannel.Where(Function(dr As dtsPelsaFen.ActuatorChannelRow) dr.ChanID = e.ChanID)(0)
     Dim rwAct As dtsPelsaFen.ActuatorChannelRow = ActuatorChannelBindingSource.At(Of dtsPelsaFen.ActuatorChannelRow)()
 
     If rwAct.ChanID = e.ChanID Then

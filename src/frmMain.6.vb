@@ -130,7 +130,7 @@ Partial Public Class frmMain
                 Value = New Values(Me.DtsPelsaFen, lstRecChnData, lstSendChnData, dictucSend)
                 InfoReg = New InfoRegister(DtsPelsaFen.Info(0), DtsPelsaFen.Repeater, AddressOf RedirectData)
                 ' Load the empty profile row
-                rwProfileEmpty = (From row In DtsPelsaFen.Profile Where row.D1 = 0).ElementAtOrDefault(0)
+                rwProfileEmpty = (From row In DtsPelsaFen.Profile Where row.OrgByteRow.NumberOfDB = 0).ElementAtOrDefault(0)
                 ' Registers are bound to the scheduler and device 0 only when the port is open.
                 ' Actuator registers are never bound on Rx64, which has no actuator channels in
                 ' use.

@@ -21,6 +21,9 @@ Public Class DataSetTests
         Assert.All(dts.ReceiveChannel, Sub(r) Assert.Equal(0, r.SensorRow.ProfileRow.OrgByteRow.NumberOfDB))
         Assert.All(dts.SendChannel, Sub(r) Assert.Equal(0, r.SimulSensorRow.ProfileRow.OrgByteRow.NumberOfDB))
         Assert.All(dts.ActuatorChannel, Sub(r) Assert.Equal(0, r.TransceiverRow.ProfileRow.OrgByteRow.NumberOfDB))
+        ' The empty profile's bytes are blank, which WriteProfile sends as 0.
+        Dim empty = dts.ReceiveChannel(0).SensorRow.ProfileRow
+        Assert.Equal({"", "", ""}, {empty.OrgByteRow.OrgByteValue, empty.FuncByteRow.FuncByteValue, empty.TypeByteValue})
     End Sub
 
     <Fact>
