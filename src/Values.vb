@@ -1,5 +1,5 @@
 Imports base
-Imports dtsPelsaFen
+Imports PelsaFen.dtsPelsaFen
 Imports HelpersSmallEd.Ctrls
 Imports PelsaFen.ModbusScheduler
 Imports PelsaFen.Register
@@ -352,7 +352,7 @@ Public Class Values
         Dim cntAvailFuncs = availFuncs.Count
 
         'Check availabilities of all the functions
-        For Each availFunc In availFuncs
+        For Each availFunc As AvailFuncRow In availFuncs
 
             For Each avGroup In availFuncsGroup
                 'If avGroup has only one element of if availFunc is not included in avGroup, skipp avGroup

@@ -114,6 +114,8 @@ Public MustInherit Class ChannelData(Of T As DataRow, T1 As BaseRegister(Of T))
     ''' <remarks></remarks>
     Public Sub ClearData()
         InitData(_number)
+        ' The availability bits recorded by SetAvail went with the old data.
+        AvailOffsets.Clear()
     End Sub
 
     ''' <summary>
@@ -198,10 +200,10 @@ Public MustInherit Class ChannelData(Of T As DataRow, T1 As BaseRegister(Of T))
             Dim RwEnum As dtsPelsaFen.EnumFuncRow = rwMVF.EnumFuncRow
             Dim lstAvail As List(Of dtsPelsaFen.AvailFuncRow) = GetAvail(RwEnum.GetAvailFuncRows, rwVal, dev)
             If Not IsFuncAllowed(lstAvail) Then
-                ' This method only clears Avail; it never sets it to True.
                 rwVal.Avail = False
                 Return False
             End If
+            rwVal.Avail = True
             rwVal.ValueTitle = RwEnum.FunctionTitle
             Dim value As UInt32 = GetValueFromByteArray(RwEnum.Offset, RwEnum.Size)
             ' Check which entry to attach
@@ -222,6 +224,7 @@ Public MustInherit Class ChannelData(Of T As DataRow, T1 As BaseRegister(Of T))
                 rwVal.Avail = False
                 Return False
             End If
+            rwVal.Avail = True
             rwVal.ValueTitle = rwLin.FunctionTitle
             Dim value As UInt32 = GetValueFromByteArray(rwLin.Offset, rwLin.Size)
             Dim tmp As Integer = rwLin.RangeMax - rwLin.RangeMin
@@ -348,7 +351,7 @@ Public MustInherit Class ChannelData(Of T As DataRow, T1 As BaseRegister(Of T))
         If Avail Then
             For Each rwAvail As dtsPelsaFen.AvailFuncRow In rwsAvail
                 ' An offset already recorded by an enabling call keeps its value until
-                ' ResetOffsets, so the first field that enables a shared bit wins.
+                ' ResetOffsets or ClearData, so the first field that enables a shared bit wins.
                 If AvailOffsets.Contains(rwAvail.Offset) Then Continue For
                 PutValueIntoByteArray(rwAvail.ValueForAvailMin, rwAvail.Offset, rwAvail.Size)
                 AvailOffsets.Add(rwAvail.Offset)

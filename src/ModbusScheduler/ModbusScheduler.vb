@@ -162,9 +162,9 @@ Partial Public Class ModbusScheduler
 
             Try
                 If t.callbackGUI IsNot Nothing Then
-                    t.callbackGUI(t)
+                    t.callbackGUI.Invoke(t)
                 ElseIf t.callbackResult IsNot Nothing Then
-                    t.callbackResult(t)
+                    t.callbackResult.Invoke(t)
                 End If
             Catch ex As Exception
                 Debug.WriteLine("ModbusScheduler: result of " & t.command.ToString & " at " & t.startAddress & ": " & ex.Message)

@@ -156,4 +156,26 @@ Public Class DialogTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Wait_ClosesWhenSchedulerRaisesEmpty()
+        ' The port stays closed, so the one request fails at once; the emptied queue raises Empty.
+        Using port As New IO.Ports.SerialPort("/dev/ttyUSB99")
+            Dim sched As New ModbusScheduler.ModbusScheduler(New Dictionary(Of Integer, mbDevice), True, port)
+            Using f As New frmWait(sched)
+                f.Show()
+                Application.DoEvents()
+                Assert.False(f.IsDisposed)
+                sched.StartMB()
+                sched.Add(New ModbusScheduler.Transaction(ModbusScheduler.MB_COMMAND.READ_REGISTERS, 1, 0, 1, Nothing, Nothing, Nothing))
+                Dim deadline = Now.AddSeconds(10)
+                While Not f.IsDisposed AndAlso Now < deadline
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(10)
+                End While
+                sched.StoppMB()
+                Assert.True(f.IsDisposed)
+            End Using
+        End Using
+    End Sub
+
 End Class
