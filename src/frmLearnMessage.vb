@@ -1,5 +1,3 @@
-Imports PelsaFen.SensorInfo
-
 ''' <summary>
 ''' Shown while a teach-in runs on one register: the receive register of a sensor channel or the
 ''' register of an actuator channel (the other argument is Nothing). It waits for that register's
@@ -12,7 +10,7 @@ Public Class frmLearnMessage
     Private WithEvents _recRegister As Register.ReceiveRegister
     Private WithEvents _actRegister As Register.ActRegister
     Private _learning As Boolean = True
-    Private _result As TEACHIN_RESULT?
+    Private _result As SensorInfo.TEACHIN_RESULT?
 
     ''' <summary>True when the teach-in ended with TEACHEDIN or SMARTACK_TCHDIN.</summary>
     Public ReadOnly Property IsTeachedIn As Boolean
@@ -36,7 +34,7 @@ Public Class frmLearnMessage
     ''' LearnReady comes from the scheduler's thread: the result is kept and handed to the UI
     ''' thread. A result that comes before the form has its window is taken up when it is shown.
     ''' </summary>
-    Private Sub LearnReady(ByVal sender As Object, ByVal e As LearnArgs) Handles _recRegister.LearnReady, _actRegister.LearnReady
+    Private Sub LearnReady(ByVal sender As Object, ByVal e As SensorInfo.LearnArgs) Handles _recRegister.LearnReady, _actRegister.LearnReady
         _result = e.TeachInResult
         If Me.IsHandleCreated AndAlso Not Me.IsDisposed Then
             Me.BeginInvoke(New Action(AddressOf ShowPendingResult))
@@ -47,20 +45,20 @@ Public Class frmLearnMessage
         If _result.HasValue Then ShowResult(_result.Value)
     End Sub
 
-    Private Sub ShowResult(ByVal result As TEACHIN_RESULT)
+    Private Sub ShowResult(ByVal result As SensorInfo.TEACHIN_RESULT)
         If Not _learning OrElse Me.IsDisposed Then Return
         _learning = False
         Select Case result
-            Case TEACHIN_RESULT.TEACHEDIN, TEACHIN_RESULT.SMARTACK_TCHDIN
+            Case SensorInfo.TEACHIN_RESULT.TEACHEDIN, SensorInfo.TEACHIN_RESULT.SMARTACK_TCHDIN
                 _IsTeachedIn = True
                 DialogResult = DialogResult.OK
                 Close()
                 Return
-            Case TEACHIN_RESULT.CANCELED
+            Case SensorInfo.TEACHIN_RESULT.CANCELED
                 lblMessage.Text = "The teach-in was canceled."
-            Case TEACHIN_RESULT.TIMEOUT
+            Case SensorInfo.TEACHIN_RESULT.TIMEOUT
                 lblMessage.Text = "The teach-in timed out: no teach-in telegram arrived."
-            Case TEACHIN_RESULT.SMARTACK_NOTVALID
+            Case SensorInfo.TEACHIN_RESULT.SMARTACK_NOTVALID
                 lblMessage.Text = "The smart acknowledge teach-in is not valid."
             Case Else
                 lblMessage.Text = "The teach-in failed (result " & CInt(result).ToString & ")."
