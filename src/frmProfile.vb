@@ -39,16 +39,10 @@ Public Class frmProfile
     End Sub
 
     ''' <summary>
-    ''' The owner (set by ShowDialog(owner)) holds the DataSet in its designer member DtsPelsaFen,
-    ''' as frmMain does; it is found by that name, so frmProfile does not depend on the owner's type.
+    ''' The owner (set by ShowDialog(frmMain)) holds the DataSet.
     ''' </summary>
     Private Sub frmProfile_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim member As System.Reflection.PropertyInfo = Nothing
-        If Owner IsNot Nothing Then
-            member = Owner.GetType().GetProperty("DtsPelsaFen", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic)
-        End If
-        If member Is Nothing Then Throw New InvalidOperationException("frmProfile needs an owner form holding a DtsPelsaFen.")
-        _dts = CType(member.GetValue(Owner), dtsPelsaFen)
+        _dts = DirectCast(Owner, frmMain).DtsPelsaFen
 
         ManuBindingSource.DataMember = "Manufacturer"
         ManuBindingSource.DataSource = _dts

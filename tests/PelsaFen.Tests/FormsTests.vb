@@ -4,12 +4,6 @@
 ''' </summary>
 Public Class FormsTests
 
-    ''' <summary>Stands for frmMain as the owner of frmProfile: a form holding a DtsPelsaFen.</summary>
-    Private Class OwnerForm
-        Inherits Form
-        Friend WithEvents DtsPelsaFen As New dtsPelsaFen
-    End Class
-
     Private Shared Function LoadDts() As dtsPelsaFen
         Dim dts As New dtsPelsaFen
         dts.ReadXml(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "XML", "dts.xml"))
@@ -46,8 +40,8 @@ Public Class FormsTests
 
     <Fact>
     Public Sub Profile_OffersSensorProfilesAndHandsBackRowsOfTheOwnersDataSet()
-        Using owner As New OwnerForm, frm As New frmProfile(False, DEVICE.SENSOR)
-            owner.DtsPelsaFen = LoadDts()
+        Using h As New MainHarness, frm As New frmProfile(False, DEVICE.SENSOR)
+            Dim owner = h.Main
             frm.Show(owner)
             Dim lb = Find(Of ListBox)(frm, "lbProfile")
             Assert.True(lb.Items.Count > 0)
@@ -76,10 +70,9 @@ Public Class FormsTests
 
     <Fact>
     Public Sub Profile_AddsProfileAndManufacturerOnce_AndSetsNewProfileNewManu()
-        Using owner As New OwnerForm, frm As New frmProfile(True, DEVICE.SIMUL_SENSOR)
-            Dim dts = LoadDts()
-            owner.DtsPelsaFen = dts
-            frm.Show(owner)
+        Using h As New MainHarness, frm As New frmProfile(True, DEVICE.SIMUL_SENSOR)
+            Dim dts = h.Main.DtsPelsaFen
+            frm.Show(h.Main)
             Dim orgs = dts.OrgByte.Count, funcs = dts.FuncByte.Count, profiles = dts.Profile.Count, manus = dts.Manufacturer.Count
             Dim newProfile = Sub(d As frmNewProfile)
                                  Dim cb = Find(Of ComboBox)(d, "cbOrg")
