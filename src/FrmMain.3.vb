@@ -20,6 +20,8 @@ Partial Public Class frmMain
                 Dim rec As New ReceiveChannelData(rwRec, lstLogData, AddressOf RedirectData, .Manufacturer)
                 AddHandler rec.NewProfile, AddressOf NewProfile
                 AddHandler rec.DataReady, AddressOf RecDataReady
+                ' RSSI and telegram count come after the data; Mono's bound boxes show them on a reset.
+                AddHandler rec.Register.InfoReady, Sub(s, e) SensorBindingSource.ResetBindings(False)
                 lstRecChnData.Add(rec)
 
             Next
@@ -38,6 +40,7 @@ Partial Public Class frmMain
                 AddHandler act.NewProfile, AddressOf NewActProfile
 
                 AddHandler act.DataReady, AddressOf ActDataReady
+                AddHandler act.Register.InfoReady, Sub(s, e) TransceiverBindingSource.ResetBindings(False)
                 lstActChnData.Add(act)
             Next
 

@@ -89,6 +89,18 @@ Partial Public Class frmMain : Inherits System.Windows.Forms.Form
         ' Starting the tool from another directory makes it look for a different dts.xml.
         Me.DtsPelsaFen.Register(Me, False).DataFile(System.Environment.CurrentDirectory & "\XML\dts.xml").Fill()
 
+        ' Mono drops a relation DataMember that its parent BindingSource cannot list while the
+        ' designer initializes them (the child then shares, and resets, its parent's list); set
+        ' again once the rows are there, parents first.
+        FuncByteBindingSource.DataMember = "FK_OrgByte_FuncByte"
+        ProfileBindingSource.DataMember = "FK_FuncByte_Profile"
+        MapDeviceValueBindingSource.DataMember = "FK_Sensor_MapDeviceValue"
+        ValueBindingSource.DataMember = "FK_MapDeviceValue_Value"
+        MapDeviceValueBindingSourceSim.DataMember = "FK_SimulSensor_MapDeviceValue"
+        ValueBindingSourceSim.DataMember = "FK_MapDeviceValue_Value"
+        MapDevBindingSourceTrans.DataMember = "FK_Transceiver_MapDeviceValue"
+        ValueBindingSourceTrans.DataMember = "FK_MapDeviceValue_Value"
+
     End Sub
 
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

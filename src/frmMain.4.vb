@@ -548,6 +548,9 @@ Partial Public Class frmMain
                     End If
                     lstRecChnData(rwChan.ChanID - 1).SetTBData(lstRecTB)
                 End If
+                ' Mono moves a child BindingSource to a new first row, and lists a new row's
+                ' children, only when the list is reset.
+                MapDeviceValueBindingSource.ResetBindings(False)
                 BindingSourceX.FilterX(ValueBindingSource, "Avail=?", True)
             Case DEVICE.SIMUL_SENSOR
                 Dim rwChan As dtsPelsaFen.SendChannelRow
@@ -562,6 +565,7 @@ Partial Public Class frmMain
                             btCalcSendData.Visible = True
 
                             Dim rwValArr As dtsPelsaFen.ValueRow() = rwChan.SimulSensorRow.GetMapDeviceValueRows()(0).GetValueRows()
+                            MapDeviceValueBindingSourceSim.ResetBindings(False)
                             AddUcSendVal(rwChan)
                             ' ComposeAllValues runs after AddUcSendVal, so the value controls it
                             ' works with already exist.
@@ -596,9 +600,12 @@ Partial Public Class frmMain
 
             ' data source-main
             rwVal.srcMain.DataSource = DtsPelsaFen
+            ' A view of the one value row, before the control is placed: its columns are the
+            ' properties the control's bindings look for when it is created.
+            rwVal.ValueBindingSource.DataSource = New DataView(DtsPelsaFen.Value)
+            rwVal.ValueBindingSource.Filter = "ValueID = " & rwValObj("ValueID")
             lstucRecValue.Add(rwVal)
             flowPanel.Controls.Add(rwVal)
-            rwVal.ValueBindingSource.DataSource = rwValObj
         Next rwValObj
 
         flowPanel.ResumeLayout()

@@ -445,6 +445,9 @@ Partial Public Class frmMain
 
     SensorBindingSourceDGV.ResetBindings(False)
     ReceiveChannelBindingSource.ResetBindings(False)
+    ' Mono's bound boxes and value controls show a row's new values only after a reset.
+    SensorBindingSource.ResetBindings(False)
+    lstucRecValue.ForEach(Sub(uc) uc.Reset())
 
   End Sub
 
@@ -474,6 +477,7 @@ Partial Public Class frmMain
 
     SimulSensorBindingSourceDGV.ResetBindings(False)
     SendChannelBindingSource.ResetBindings(False)
+    SimulSensorBindingSource.ResetBindings(False)
 
   End Sub
 
@@ -514,6 +518,7 @@ Partial Public Class frmMain
 
     TransceiverBindingSourceDGV.ResetBindings(False)
     ActuatorChannelBindingSource.ResetBindings(False)
+    TransceiverBindingSource.ResetBindings(False)
 
   End Sub
 
@@ -814,6 +819,8 @@ Partial Public Class frmMain
   Private Sub SetInfoReg()
 
     Dim rwInfo As dtsPelsaFen.InfoRow = dtsPelsaFen.Info(0)
+    ' Under Mono a change of the row's values does not reach the bound boxes, so they are reread.
+    InfoBindingSource.ResetBindings(False)
     ' Formats as eight upper-case hex digits, e.g. 255 becomes "000000FF".
     tbBaseID.Text = rwInfo.BaseID.ToString("X8")
 

@@ -5,8 +5,8 @@
  * It also wraps tcsetattr: a pseudo-terminal keeps neither parity nor 7 data bits, so a later
  * open asking for them gets EINVAL; then the call is retried with parity cleared and 8 data bits
  * (the line ignores these settings anyway).
- * Built by stubs/build-wire (gcc -shared -fPIC) into run/; preloaded into the program, the tests
- * and the device stand-in. The one file of the project that is not Visual Basic.
+ * Built by wire_build in stubs/wire.sh (gcc -shared -fPIC) into run/; preloaded into the program,
+ * the tests and the device stand-in. The one file of the project that is not Visual Basic.
  */
 #define _GNU_SOURCE
 #include <dlfcn.h>

@@ -21,6 +21,9 @@ Namespace Data
         End Sub
 
         Private Sub DataValidate(sender As Object, dataArg As DataArgs)
+            ' The reading's flag bytes are the channel's data (GetData), as a receive channel keeps
+            ' its telegram's bytes.
+            Data = dataArg.Data
             ' Stored first because AddLogData reads the status byte.
             _statusByte.StatusByte = dataArg.StatusByte
             ' Logging also happens for readings that carry a new profile. Empty profiles are never

@@ -16,9 +16,9 @@ Public Class RegisterTests
     Private dts As dtsPelsaFen
 
     Private Sub Open(Optional rtu As Boolean = True, Optional slave As Byte = 1)
-        ' 8N1 on both lines: a pseudo-terminal keeps neither parity nor 7 data bits, and glibc then
-        ' refuses the settings on every open after a line's first one (IOException "Invalid argument").
-        port = New SerialPort(If(rtu, "/dev/ttyUSB90", "/dev/ttyUSB91"), 19200, Parity.None, 8, StopBits.One)
+        ' The line settings the program takes for each mode.
+        Dim m As New clModbus(If(rtu, "/dev/ttyUSB90", "/dev/ttyUSB91"), 19200, Parity.Even, rtu, slave)
+        port = New SerialPort(m.ComName, m.Baudrate, m.Parity, m.DataBits, m.StoppBits)
         port.Open()
         dev = New mbDevice(slave, 1, 3)
         sched = New ModbusScheduler.ModbusScheduler(New Dictionary(Of Integer, mbDevice) From {{0, dev}}, rtu, port)
