@@ -174,16 +174,6 @@ Public Class FormsTests
         End Sub
     End Class
 
-    ''' <summary>Runs the UI's messages until cond holds or the time is up; returns cond.</summary>
-    Private Shared Function WaitFor(cond As Func(Of Boolean), Optional ms As Integer = 8000) As Boolean
-        Dim sw = System.Diagnostics.Stopwatch.StartNew()
-        While Not cond() AndAlso sw.ElapsedMilliseconds < ms
-            Application.DoEvents()
-            System.Threading.Thread.Sleep(10)
-        End While
-        Return cond()
-    End Function
-
     ''' <summary>
     ''' Shows frm modally; act runs from a timer in its message loop once it is shown. The form is
     ''' closed after ms at the latest, so no test can hang on it.
@@ -249,7 +239,7 @@ Public Class FormsTests
                 ShowModal(frm, Sub(f)
                                    reg.StopLearn()
                                    Dim msg = Find(Of Label)(f, "lblMessage")
-                                   Assert.True(WaitFor(Function() msg.Text.Contains("canceled")))
+                                   Assert.True(MainHarness.WaitFor(Function() msg.Text.Contains("canceled")))
                                    Find(Of Button)(f, "btCancel").PerformClick()
                                End Sub)
                 Assert.False(frm.IsTeachedIn)
@@ -262,7 +252,7 @@ Public Class FormsTests
                 ShowModal(frm, Sub(f) Find(Of Button)(f, "btCancel").PerformClick())
                 Assert.False(frm.IsTeachedIn)
             End Using
-            Assert.True(WaitFor(Function() results.Count = 2))
+            Assert.True(MainHarness.WaitFor(Function() results.Count = 2))
             Assert.Equal(SensorInfo.TEACHIN_RESULT.CANCELED, results(1))
         End Using
     End Sub
@@ -311,7 +301,7 @@ Public Class FormsTests
             reg.Write(New UShort() {&HA5, &H20, &H1, &HB, &H180, &HA1B2, 3, 50, 0, &H13, 215}, 0)
             reg.Read()
             Dim temperature = Find(Of Label)(uc, "lblTemperature")
-            Assert.True(WaitFor(Function() temperature.Text = (21.5).ToString("0.0")))
+            Assert.True(MainHarness.WaitFor(Function() temperature.Text = (21.5).ToString("0.0")))
             Dim shown = {"lblRecTime", "lblEnOceanID", "lblMan", "lblOrg", "lblFunc", "lblType", "lblFlags"}.Select(Function(n) Find(Of Label)(uc, n).Text)
             Assert.Equal({"3", "0180A1B2", "00B", "A5", "20", "01", "13"}, shown.ToArray())
         End Using

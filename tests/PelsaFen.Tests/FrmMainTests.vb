@@ -207,13 +207,6 @@ Public Class FrmMainTests
         End Using
     End Sub
 
-    <Fact(Skip:="Mono 6.8 finds the opener (stubs/opener/xdg-open) on PATH but never runs it: Process.Start of a web address throws Win32Exception")>
-    Public Sub Documentation_OpensTheSpecificationThroughTheOpener()
-        Using h As New MainHarness
-            h.Main.DocumentationToolStripMenuItem.PerformClick()
-        End Using
-    End Sub
-
     <Fact>
     Public Sub GatewayNotAnswering_GivesNoCommunication()
         Using h As New MainHarness
