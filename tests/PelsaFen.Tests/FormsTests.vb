@@ -119,6 +119,18 @@ Public Class FormsTests
     End Sub
 
     <Fact>
+    Public Sub Login_ShowsMainAndClosesWithIt()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Using login As New frmLogin
+            login.Show()
+            Assert.True(MainHarness.WaitFor(Function() Application.OpenForms.OfType(Of frmMain)().Any(Function(f) f.Visible)))
+            Assert.False(login.Visible)
+            Application.OpenForms.OfType(Of frmMain)().Single().Close()
+            Assert.True(MainHarness.WaitFor(Function() login.IsDisposed OrElse Not Application.OpenForms.Cast(Of Form)().Contains(login)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Password_RefusesUnsetAndWrongPassword_AcceptsTheSetOne()
         SetPassword("")
         Try
