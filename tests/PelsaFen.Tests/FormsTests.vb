@@ -111,13 +111,6 @@ Public Class FormsTests
         End Using
     End Sub
 
-    ''' <summary>Sets the user setting frmPassword compares with, as the person running the program would.</summary>
-    Private Shared Sub SetPassword(value As String)
-        Dim settingsType = GetType(frmPassword).Assembly.GetType("PelsaFen.My.MySettings")
-        Dim settings = settingsType.GetProperty("Default").GetValue(Nothing)
-        settingsType.GetProperty("BaseIDPassword").SetValue(settings, value)
-    End Sub
-
     <Fact>
     Public Sub Login_ShowsMainAndClosesWithIt()
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
@@ -132,7 +125,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub Password_RefusesUnsetAndWrongPassword_AcceptsTheSetOne()
-        SetPassword("")
+        MainHarness.SetPassword("")
         Try
             Using frm As New frmPassword
                 frm.Show()
@@ -145,7 +138,7 @@ Public Class FormsTests
                 Assert.False(frm.IsPasswordOK)
                 Assert.Contains("No password is set", msg.Text)
 
-                SetPassword("Pw-4711")
+                MainHarness.SetPassword("Pw-4711")
                 tb.Text = "pw-4711"
                 ok.PerformClick()
                 Assert.False(frm.IsPasswordOK)
@@ -158,7 +151,7 @@ Public Class FormsTests
                 Assert.Equal(DialogResult.OK, frm.DialogResult)
             End Using
         Finally
-            SetPassword("")
+            MainHarness.SetPassword("")
         End Try
     End Sub
 

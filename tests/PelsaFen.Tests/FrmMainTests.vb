@@ -6,10 +6,6 @@ Public Class FrmMainTests
 
     Private Shared ReadOnly Here As String = AppDomain.CurrentDomain.BaseDirectory
 
-    Private Shared Sub SetPassword(value As String)
-        PelsaFen.My.MySettings.Default.BaseIDPassword = value
-    End Sub
-
     <Fact>
     Public Sub InitCom_ReadsTheInfoAndEveryChannel_CloseComClosesThePort_InitComOpensItAgain()
         Using h As New MainHarness
@@ -185,7 +181,7 @@ Public Class FrmMainTests
         Using h As New MainHarness
             h.OpenCom()
             h.Main.ExpertToolStripMenuItem.PerformClick()
-            SetPassword("Pw-mainA")
+            MainHarness.SetPassword("Pw-mainA")
             Try
                 h.Keeping(Sub()
                               MainHarness.Answering(Of Form)(Sub() h.Main.ChangeBaseIDToolStripMenuItem.PerformClick(), h.Reply(other:=
@@ -202,7 +198,7 @@ Public Class FrmMainTests
                               Assert.Equal(New UShort() {&HFF, &H80, 0, &H80}, h.Regs(8, 4))
                           End Sub)
             Finally
-                SetPassword("")
+                MainHarness.SetPassword("")
             End Try
         End Using
     End Sub

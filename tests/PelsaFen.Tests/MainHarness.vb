@@ -175,6 +175,11 @@ Public NotInheritable Class MainHarness
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Sets the user setting frmPassword compares with, as the person running the program would.</summary>
+    Public Shared Sub SetPassword(value As String)
+        PelsaFen.My.MySettings.Default.BaseIDPassword = value
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Main.Close()
         Main.Dispose()
