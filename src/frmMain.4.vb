@@ -603,7 +603,7 @@ Partial Public Class frmMain
             ' A view of the one value row, before the control is placed: its columns are the
             ' properties the control's bindings look for when it is created.
             rwVal.ValueBindingSource.DataSource = New DataView(DtsPelsaFen.Value)
-            rwVal.ValueBindingSource.Filter = "ValueID = " & rwValObj("ValueID")
+            BindingSourceX.FilterX(rwVal.ValueBindingSource, "ValueID=?", rwValObj("ValueID"))
             lstucRecValue.Add(rwVal)
             flowPanel.Controls.Add(rwVal)
         Next rwValObj

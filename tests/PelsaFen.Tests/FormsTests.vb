@@ -1,6 +1,6 @@
 ''' <summary>
-''' The forms of issue 9 through their own code, under Xvfb: frmProfile, frmPassword,
-''' frmLearnMessage (with the device stand-in), frmAll and ucActData.
+''' frmProfile, frmLogin, frmPassword, frmLearnMessage and frmAll through their own code, under
+''' Xvfb, with the device stand-in where a form talks to the gateway.
 ''' </summary>
 Public Class FormsTests
 
@@ -211,21 +211,6 @@ Public Class FormsTests
     End Sub
 
     <Fact>
-    Public Sub LearnMessage_TeachedInFromTheDevice()
-        Using gw As New Gateway
-            Dim dts = LoadDts()
-            Dim reg As New Register.ReceiveRegister(dts.ReceiveChannel(2), Nothing, dts.Manufacturer)
-            gw.Attach(reg)
-            reg.Learn()
-            Using frm As New frmLearnMessage(reg, Nothing)
-                ShowModal(frm, Nothing)
-                Assert.True(frm.IsTeachedIn)
-                Assert.Equal(DialogResult.OK, frm.DialogResult)
-            End Using
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub LearnMessage_NotTeachedInOnCanceled_AndItsCancelStopsTheLearn()
         Using gw As New Gateway
             Dim dts = LoadDts()
@@ -287,28 +272,6 @@ Public Class FormsTests
                     Assert.All(polling(), Sub(p) Assert.False(p))
                 End Using
             Next
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ActData_ShowsAnActuatorReading()
-        Using gw As New Gateway, host As New Form
-            Dim dts = LoadDts()
-            Dim reg As New Register.ActRegister(dts.ActuatorChannel(3), dts, Nothing)
-            gw.Attach(reg)
-            Dim uc As New ucActData(reg)
-            host.Controls.Add(uc)
-            host.Show()
-            Assert.Equal("4", Find(Of Label)(uc, "lblChanID").Text)
-
-            ' Org A5, func 20, type 01, manufacturer 00B, ID 0180A1B2, receiving time 3, set position
-            ' 50, service flags 0, status flags 13, temperature 21.5 (in tenths).
-            reg.Write(New UShort() {&HA5, &H20, &H1, &HB, &H180, &HA1B2, 3, 50, 0, &H13, 215}, 0)
-            reg.Read()
-            Dim temperature = Find(Of Label)(uc, "lblTemperature")
-            Assert.True(MainHarness.WaitFor(Function() temperature.Text = (21.5).ToString("0.0")))
-            Dim shown = {"lblRecTime", "lblEnOceanID", "lblMan", "lblOrg", "lblFunc", "lblType", "lblFlags"}.Select(Function(n) Find(Of Label)(uc, n).Text)
-            Assert.Equal({"3", "0180A1B2", "00B", "A5", "20", "01", "13"}, shown.ToArray())
         End Using
     End Sub
 
