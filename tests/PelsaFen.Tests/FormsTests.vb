@@ -179,37 +179,6 @@ Public Class FormsTests
         End Sub
     End Class
 
-    ''' <summary>
-    ''' Shows frm modally; act runs from a timer in its message loop once it is shown. The form is
-    ''' closed after ms at the latest, so no test can hang on it.
-    ''' </summary>
-    Private Shared Sub ShowModal(Of T As Form)(frm As T, act As Action(Of T), Optional ms As Integer = 10000)
-        Dim failure As Exception = Nothing
-        Dim started = False
-        Dim sw = System.Diagnostics.Stopwatch.StartNew()
-        Using tmr As New Timer With {.Interval = 50}
-            AddHandler tmr.Tick, Sub()
-                                     If Not frm.Visible Then Return
-                                     If sw.ElapsedMilliseconds > ms Then
-                                         tmr.Stop()
-                                         frm.Close()
-                                     ElseIf Not started Then
-                                         started = True
-                                         Try
-                                             If act IsNot Nothing Then act(frm)
-                                         Catch ex As Exception
-                                             failure = ex
-                                             tmr.Stop()
-                                             frm.Close()
-                                         End Try
-                                     End If
-                                 End Sub
-            tmr.Start()
-            frm.ShowDialog()
-        End Using
-        If failure IsNot Nothing Then Throw New Exception("in " & GetType(T).Name, failure)
-    End Sub
-
     <Fact>
     Public Sub LearnMessage_NotTeachedInOnCanceled_AndItsCancelStopsTheLearn()
         Using gw As New Gateway
@@ -226,12 +195,13 @@ Public Class FormsTests
             ' Stopped from elsewhere: the form shows CANCELED and stays until closed.
             reg.Learn()
             Using frm As New frmLearnMessage(Nothing, reg)
-                ShowModal(frm, Sub(f)
-                                   reg.StopLearn()
-                                   Dim msg = Find(Of Label)(f, "lblMessage")
-                                   Assert.True(MainHarness.WaitFor(Function() msg.Text.Contains("canceled")))
-                                   Find(Of Button)(f, "btCancel").PerformClick()
-                               End Sub)
+                MainHarness.Dialogs(Sub() frm.ShowDialog(),
+                                    Sub(f)
+                                        reg.StopLearn()
+                                        Dim msg = Find(Of Label)(f, "lblMessage")
+                                        Assert.True(MainHarness.WaitFor(Function() msg.Text.Contains("canceled")))
+                                        Find(Of Button)(f, "btCancel").PerformClick()
+                                    End Sub, 10000)
                 Assert.False(frm.IsTeachedIn)
             End Using
             Assert.Equal({SensorInfo.TEACHIN_RESULT.CANCELED}, results.ToArray())
@@ -239,7 +209,7 @@ Public Class FormsTests
             ' The form's Cancel ends the teach-in.
             reg.Learn()
             Using frm As New frmLearnMessage(Nothing, reg)
-                ShowModal(frm, Sub(f) Find(Of Button)(f, "btCancel").PerformClick())
+                MainHarness.Dialogs(Sub() frm.ShowDialog(), Sub(f) Find(Of Button)(f, "btCancel").PerformClick(), 10000)
                 Assert.False(frm.IsTeachedIn)
             End Using
             Assert.True(MainHarness.WaitFor(Function() results.Count = 2))

@@ -59,22 +59,17 @@ Public NotInheritable Class MainHarness
 
     ''' <summary>
     ''' Runs act; each modal form of type T that opens meanwhile is handed to answer (a MessageBox
-    ''' when T is Form and answer Nothing: closed). Returns how many were answered.
+    ''' when T is Form and answer Nothing: closed), through Dialogs without its time limit. Returns
+    ''' how many were answered.
     ''' </summary>
     Public Shared Function Answering(Of T As Form)(act As Action, Optional answer As Action(Of T) = Nothing) As Integer
-        Dim seen As New HashSet(Of Form)
-        Using tmr As New Timer With {.Interval = 100}
-            AddHandler tmr.Tick, Sub()
-                                     For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                         If f.Visible AndAlso f.Modal AndAlso TypeOf f Is T AndAlso seen.Add(f) Then
-                                             If answer Is Nothing Then f.Close() Else answer(CType(f, T))
-                                         End If
-                                     Next
-                                 End Sub
-            tmr.Start()
-            act()
-        End Using
-        Return seen.Count
+        Dim count = 0
+        Dialogs(act, Sub(f)
+                         If Not TypeOf f Is T Then Return
+                         count += 1
+                         If answer Is Nothing Then f.Close() Else answer(CType(f, T))
+                     End Sub, Integer.MaxValue)
+        Return count
     End Function
 
     ''' <summary>Runs one request on the form's own scheduler, behind what is queued, and returns its answer.</summary>
@@ -146,10 +141,12 @@ Public NotInheritable Class MainHarness
     ''' <summary>
     ''' Runs act; each modal form that opens meanwhile is handed once to answer (one that closes by
     ''' itself, like frmLearnMessage, may be left alone). A modal form still open after ms is closed,
-    ''' so nothing hangs. Returns the names of the forms' types in the order they came.
+    ''' and so is one whose answer throws, so nothing hangs; that exception is thrown once act has
+    ''' returned. Returns the names of the forms' types in the order they came.
     ''' </summary>
     Public Shared Function Dialogs(act As Action, answer As Action(Of Form), Optional ms As Integer = 20000) As List(Of String)
         Dim seen As New List(Of Form)
+        Dim failure As Exception = Nothing
         Dim sw = Diagnostics.Stopwatch.StartNew()
         Using tmr As New Timer With {.Interval = 100}
             AddHandler tmr.Tick, Sub()
@@ -157,7 +154,12 @@ Public NotInheritable Class MainHarness
                                          If Not (f.Visible AndAlso f.Modal) Then Continue For
                                          If Not seen.Contains(f) Then
                                              seen.Add(f)
-                                             answer(f)
+                                             Try
+                                                 answer(f)
+                                             Catch ex As Exception
+                                                 If failure Is Nothing Then failure = ex
+                                                 f.Close()
+                                             End Try
                                          ElseIf sw.ElapsedMilliseconds > ms Then
                                              f.Close()
                                          End If
@@ -166,6 +168,7 @@ Public NotInheritable Class MainHarness
             tmr.Start()
             act()
         End Using
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
         Return seen.Select(Function(f) f.GetType().Name).ToList()
     End Function
 
