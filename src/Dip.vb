@@ -19,8 +19,12 @@ Public Class Dip
             r = New Rectangle(loc_off, New Size(10, 10))
         End If
 
-        g.DrawRectangle(New Pen(Color.DarkGray), r)
-        g.FillRectangle(New SolidBrush(Color.LemonChiffon), r)
+        Using p As New Pen(Color.DarkGray)
+            g.DrawRectangle(p, r)
+        End Using
+        Using b As New SolidBrush(Color.LemonChiffon)
+            g.FillRectangle(b, r)
+        End Using
 
     End Sub
 
