@@ -147,7 +147,7 @@ Partial Public Class frmMain
             If MessageBox.Show("Already open, do you want to close first?", "Serial Port", MessageBoxButtons.YesNo) <> Windows.Forms.DialogResult.Yes Then
                 Exit Sub
             Else
-                MySerialPort.Close()
+                Call NoComm()
             End If
         End If
         Using COM As New frmCOM
@@ -189,10 +189,15 @@ Partial Public Class frmMain
         End With
 
         Try
-            ' A failed Open is only reported in a message box. The info read below still runs.
+            ' A failed Open is reported in a message box and the scheduler is stopped again.
             MySerialPort.Open()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            ModbusSchedule.StoppMB()
+            ModbusSchedule = Nothing
+            dictDev.Remove(0)
+            IsOpen = False
+            Exit Sub
         End Try
 
         ' While IsInit is True the binding-source handlers return at once. It is cleared only
@@ -548,6 +553,9 @@ Partial Public Class frmMain
 
         ' The byte boxes are rebuilt on every call, one read-only box per data byte.
         flpRec.Controls.Clear()
+        For Each oldTB In lstRecTB
+            oldTB.Dispose()
+        Next
         lstRecTB.Clear()
 
         For i As Integer = 0 To DataLen - 1
