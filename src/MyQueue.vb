@@ -8,9 +8,10 @@ Public Class MyQueue(Of T)
     End Sub
 
     ''' <summary>
-    ''' Leaves oLock Nothing, so Dequeue's SyncLock throws.
+    ''' Uses a private lock object for Dequeue's SyncLock.
     ''' </summary>
     Public Sub New()
+        oLock = New Object()
     End Sub
 
     ''' <summary>
