@@ -300,7 +300,7 @@ Public Class ActRegister
     Private Sub LearnResult(t As Transaction)
         ' 0 means the learn succeeded. Reading once fetches the taught values.
         If t.RecBuffer(0) = 0 Then
-            GetReadTransaction()
+            If Not Polling Then GetReadTransaction()
             _ModbusScheduler.Add(ReadActRegTr)
             _ModbusScheduler.Add(InfoRegTr)
         End If
