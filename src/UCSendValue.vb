@@ -52,8 +52,8 @@ Public Class ucSendValue
         ' gives 3.3 steps, rounded to 3, so the value becomes 2.0.
         Dim nbinc = (Me.nudValue.Value - Me.nudValue.Minimum) / Me.nudValue.Increment
         Dim rnbinc = Math.Round(nbinc)
-        If nbinc > rnbinc Then
-            Me.nudValue.Value = Me.nudValue.Minimum + Me.nudValue.Increment * rnbinc
+        If nbinc <> rnbinc Then
+            Me.nudValue.Value = Math.Min(Me.nudValue.Maximum, Me.nudValue.Minimum + Me.nudValue.Increment * rnbinc)
         End If
     End Sub
 
