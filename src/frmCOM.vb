@@ -101,123 +101,133 @@ Public Class frmCOM
     Private Sub frmCOM_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim g As Graphics = e.Graphics
 
-        Dim pen As New Pen(Color.DimGray, 1)
-        Dim font As New Font("Arial", 10)
+        Using pen As New Pen(Color.DimGray, 1), font As New Font("Arial", 10)
 
 
-        If tblExtra.Visible Then
-            g.DrawLines(New Pen(Color.DimGray, 3), {New Point(18, 395), New Point(18, 263), New Point(69, 263), New Point(69, 157), New Point(315, 157), New Point(315, 232), New Point(410, 232), New Point(410, 395)})
+            If tblExtra.Visible Then
+                Using thickPen As New Pen(Color.DimGray, 3)
+                    g.DrawLines(thickPen, {New Point(18, 395), New Point(18, 263), New Point(69, 263), New Point(69, 157), New Point(315, 157), New Point(315, 232), New Point(410, 232), New Point(410, 395)})
+                End Using
 
-            Dim rect As Rectangle
-            Dim colors = {Color.DarkSeaGreen, Color.DarkOrange, Color.DarkOrange, Color.Tomato}
-            For i = 0 To 3
-                rect = New Rectangle(New Point(230 + i * 15, 200), New Size(10, 10))
+                Dim rect As Rectangle
+                Dim colors = {Color.DarkSeaGreen, Color.DarkOrange, Color.DarkOrange, Color.Tomato}
+                For i = 0 To 3
+                    rect = New Rectangle(New Point(230 + i * 15, 200), New Size(10, 10))
 
+                    g.DrawRectangle(pen, rect)
+                    Using br As New SolidBrush(colors(i))
+                        g.FillRectangle(br, rect)
+                    End Using
+                Next
+
+                rect = New Rectangle(New Point(295, 180), New Size(10, 50))
                 g.DrawRectangle(pen, rect)
-                g.FillRectangle(New SolidBrush(colors(i)), rect)
-            Next
 
-            rect = New Rectangle(New Point(295, 180), New Size(10, 50))
-            g.DrawRectangle(pen, rect)
-
-            g.FillRectangle(Brushes.DarkGray, rect)
-            For i = 0 To 3
-                rect = New Rectangle(New Point(298, 185 + i * 11), New Size(4, 4))
-                g.DrawRectangle(New Pen(Brushes.DarkGoldenrod), rect)
-                g.FillRectangle(Brushes.DarkGoldenrod, rect)
-            Next
+                g.FillRectangle(Brushes.DarkGray, rect)
+                For i = 0 To 3
+                    rect = New Rectangle(New Point(298, 185 + i * 11), New Size(4, 4))
+                    Using goldPen As New Pen(Brushes.DarkGoldenrod)
+                        g.DrawRectangle(goldPen, rect)
+                    End Using
+                    g.FillRectangle(Brushes.DarkGoldenrod, rect)
+                Next
 
 
-            rect = New Rectangle(New Point(75, 180), New Size(148, 50))
-            g.DrawRectangle(pen, rect)
-            g.FillRectangle(New Drawing2D.HatchBrush(Drawing2D.HatchStyle.Percent20, Color.OldLace, Color.Gray), rect)
+                rect = New Rectangle(New Point(75, 180), New Size(148, 50))
+                g.DrawRectangle(pen, rect)
+                Using hb As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.Percent20, Color.OldLace, Color.Gray)
+                    g.FillRectangle(hb, rect)
+                End Using
 
-            For i = 0 To 7
-                g.DrawString((i + 1).ToString(), font, Brushes.DimGray, New Point(80 + i * 18, 240))
-            Next
+                For i = 0 To 7
+                    g.DrawString((i + 1).ToString(), font, Brushes.DimGray, New Point(80 + i * 18, 240))
+                Next
 
 
-            rect = New Rectangle(New Point(320, 245), New Size(52, 110))
-            g.DrawRectangle(pen, rect)
-            g.FillRectangle(New Drawing2D.HatchBrush(Drawing2D.HatchStyle.Percent20, Color.OldLace, Color.Gray), rect)
+                rect = New Rectangle(New Point(320, 245), New Size(52, 110))
+                g.DrawRectangle(pen, rect)
+                Using hb As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.Percent20, Color.OldLace, Color.Gray)
+                    g.FillRectangle(hb, rect)
+                End Using
 
-            Dim str As String
-            Dim rf As New RectangleF
-            For i = 0 To 5
-                str = (i + 1).ToString()
+                Dim str As String
+                Dim rf As New RectangleF
+                For i = 0 To 5
+                    str = (i + 1).ToString()
+                    rf.Size = g.MeasureString(str, font)
+                    rf.Location = New Point(365, 337 - i * 19)
+                    Using ma As New Drawing2D.Matrix
+                        ' Turns the numbers by -90 degrees so they read along the vertical bank.
+                        ma.RotateAt(-90, New PointF(rf.X + font.Height, rf.Y))
+                        g.Transform = ma
+                        g.DrawString(str, font, Brushes.DimGray, rf.X, rf.Y)
+                        ' Resets the transform so later drawing is not rotated.
+                        g.ResetTransform()
+                    End Using
+                Next
+
+                str = "ON"
+                g.DrawString(str, font, Brushes.DimGray, New Point(75, 160))
                 rf.Size = g.MeasureString(str, font)
-                rf.Location = New Point(365, 337 - i * 19)
+                rf.Location = New Point(283, 340)
                 Using ma As New Drawing2D.Matrix
-                    ' Turns the numbers by -90 degrees so they read along the vertical bank.
-                    ma.RotateAt(-90, New PointF(rf.X + font.Height, rf.Y))
+                    ma.RotateAt(-90, New Point(rf.X + font.Height, rf.Y))
                     g.Transform = ma
                     g.DrawString(str, font, Brushes.DimGray, rf.X, rf.Y)
-                    ' Resets the transform so later drawing is not rotated.
                     g.ResetTransform()
                 End Using
-            Next
 
-            str = "ON"
-            g.DrawString(str, font, Brushes.DimGray, New Point(75, 160))
-            rf.Size = g.MeasureString(str, font)
-            rf.Location = New Point(283, 340)
-            Using ma As New Drawing2D.Matrix
-                ma.RotateAt(-90, New Point(rf.X + font.Height, rf.Y))
-                g.Transform = ma
-                g.DrawString(str, font, Brushes.DimGray, rf.X, rf.Y)
-                g.ResetTransform()
-            End Using
+                'Modbus Switches
+                'Get the set Modbus address
+                Dim modbusAddr As Byte = nudModbusAddr.Value
+                'Draw on
+                For i = 0 To 7
+                    ' Switch i+1 shows bit i of the address, e.g. address 5 (00000101) turns on
+                    ' switches 1 and 3.
+                    Dim bit As Integer = 1 << i
+                    'Test if current Bit is set
+                    lstDipAddr(i).Paint(If(modbusAddr And bit, True, False), g)
+                Next
 
-            'Modbus Switches
-            'Get the set Modbus address
-            Dim modbusAddr As Byte = nudModbusAddr.Value
-            'Draw on
-            For i = 0 To 7
-                ' Switch i+1 shows bit i of the address, e.g. address 5 (00000101) turns on
-                ' switches 1 and 3.
-                Dim bit As Integer = 1 << i
-                'Test if current Bit is set
-                lstDipAddr(i).Paint(If(modbusAddr And bit, True, False), g)
-            Next
+                lstDip(0).Paint(cbRTU.SelectedItem.ToString() = "ASCII", g)
+                ' Switches 2 and 3 encode the baud rate as two bits; the strings must match the
+                ' cbBaudRate items.
+                Select Case cbBaudRate.SelectedItem.ToString()
+                    Case "9600"
+                        lstDip(1).Paint(False, g)
+                        lstDip(2).Paint(False, g)
 
-            lstDip(0).Paint(cbRTU.SelectedItem.ToString() = "ASCII", g)
-            ' Switches 2 and 3 encode the baud rate as two bits; the strings must match the
-            ' cbBaudRate items.
-            Select Case cbBaudRate.SelectedItem.ToString()
-                Case "9600"
-                    lstDip(1).Paint(False, g)
-                    lstDip(2).Paint(False, g)
+                    Case "19200"
+                        lstDip(1).Paint(True, g)
+                        lstDip(2).Paint(False, g)
 
-                Case "19200"
-                    lstDip(1).Paint(True, g)
-                    lstDip(2).Paint(False, g)
+                    Case "38400"
+                        lstDip(1).Paint(False, g)
+                        lstDip(2).Paint(True, g)
 
-                Case "38400"
-                    lstDip(1).Paint(False, g)
-                    lstDip(2).Paint(True, g)
+                    Case "57600"
+                        lstDip(1).Paint(True, g)
+                        lstDip(2).Paint(True, g)
+                End Select
 
-                Case "57600"
-                    lstDip(1).Paint(True, g)
-                    lstDip(2).Paint(True, g)
-            End Select
+                ' Switch 4 is on for Even, switch 5 for Odd, both off for None.
+                Select Case cbParity.SelectedItem.ToString()
+                    Case "Even"
+                        lstDip(3).Paint(True, g)
+                        lstDip(4).Paint(False, g)
 
-            ' Switch 4 is on for Even, switch 5 for Odd, both off for None.
-            Select Case cbParity.SelectedItem.ToString()
-                Case "Even"
-                    lstDip(3).Paint(True, g)
-                    lstDip(4).Paint(False, g)
+                    Case "Odd"
+                        lstDip(3).Paint(False, g)
+                        lstDip(4).Paint(True, g)
 
-                Case "Odd"
-                    lstDip(3).Paint(False, g)
-                    lstDip(4).Paint(True, g)
-
-                Case "None"
-                    lstDip(3).Paint(False, g)
-                    lstDip(4).Paint(False, g)
-            End Select
-            ' Switch 6 is always drawn on.
-            lstDip(5).Paint(True, g)
-        End If
+                    Case "None"
+                        lstDip(3).Paint(False, g)
+                        lstDip(4).Paint(False, g)
+                End Select
+                ' Switch 6 is always drawn on.
+                lstDip(5).Paint(True, g)
+            End If
+        End Using
     End Sub
     Private Sub btHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btHelp.Click
         Try
