@@ -85,9 +85,9 @@ Partial Public Class frmMain : Inherits System.Windows.Forms.Form
             .ResumeLayout()
         End With
 
-        ' The XML path is built from the current working directory, not the executable's folder.
-        ' Starting the tool from another directory makes it look for a different dts.xml.
-        Me.DtsPelsaFen.Register(Me, False).DataFile(System.Environment.CurrentDirectory & "\XML\dts.xml").Fill()
+        ' The XML path is built from the executable's folder, not the current working directory.
+        ' Starting the tool from another directory still finds the same dts.xml.
+        Me.DtsPelsaFen.Register(Me, False).DataFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "XML", "dts.xml")).Fill()
 
         ' Mono drops a relation DataMember that its parent BindingSource cannot list while the
         ' designer initializes them (the child then shares, and resets, its parent's list); set
