@@ -146,6 +146,8 @@ Partial Public Class frmMain
 
             If IsOpen AndAlso lstActChnData(rwChan.ChanID - 1).GetData().Count > 0 Then
                 splTransData.Panel2.Visible = True
+            Else
+                splTransData.Panel2.Visible = False
             End If
 
 
@@ -396,6 +398,7 @@ Partial Public Class frmMain
 
                         Value.DeleteSimSensorValues(rwChan)
                         rwChan.SimulSensorRow.ProfileRow = rwProfileEmpty
+                        rwChan.SimulSensorRow.NumberOfBytes = 0
 
                         ckbButton.Visible = False
                         rwChan.SimulSensorRow.ButtonChecked = ckbButton.Visible
