@@ -795,8 +795,8 @@ Partial Public Class frmMain
 
   Private Sub SetNoSmartAck()
 
-    ' Only channels above 32 lose smart ack.
-    For Each rec As dtsPelsaFen.ReceiveChannelRow In dtsPelsaFen.ReceiveChannel.Where(Function(dr As dtsPelsaFen.ReceiveChannelRow) dr.ChanID > 32)
+    ' All receive channels lose smart ack.
+    For Each rec As dtsPelsaFen.ReceiveChannelRow In dtsPelsaFen.ReceiveChannel
       rec.SmartAckAvail = False
     Next
 
