@@ -26,14 +26,14 @@ Partial Public Class frmMain
             Using excel As ExcelPackage = New ExcelPackage(fiLogFile)
                 worksheet = excel.Workbook.Worksheets(1)
                 Using a = worksheet.Cells("A2")
-                    ' The count is taken once, so the loop dequeues exactly that many entries.
+                    ' The count is taken once, so the loop reads exactly that many entries.
                     ' Entries queued after this point wait for the next call.
                     startCellRow = lstLogData.Count
                     ' Rows are offset from A2 by LogIndex, so each write appends below the
                     ' previous one and row 1 is never written. Example: LogIndex 5 with 3 queued
                     ' entries fills offsets 5 to 7 (sheet rows 7 to 9), and LogIndex becomes 8.
                     For i = LogIndex To startCellRow + LogIndex - 1
-                        data = lstLogData.Dequeue()
+                        data = lstLogData.ElementAt(i - LogIndex)
                         a.Offset(i, 0).Value = data.TimeStamp.ToString
                         a.Offset(i, 1).Value = data.ChanTyp
                         a.Offset(i, 2).Value = data.ChanID
@@ -52,12 +52,15 @@ Partial Public Class frmMain
                             a.Offset(i, iDataIndex + 11).Value = data.Data(iDataIndex)
                         Next
                     Next
-                    LogIndex += startCellRow
                 End Using
-                ' By now the written entries have been dequeued. If Save fails, False is returned
-                ' and those entries are not put back in the queue.
+                ' The written entries are dequeued and LogIndex advanced only after Save succeeds.
+                ' If Save fails, False is returned and those entries stay in the queue.
                 Try
                     excel.Save()
+                    For i = 1 To startCellRow
+                        lstLogData.Dequeue()
+                    Next
+                    LogIndex += startCellRow
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     Return False
@@ -736,10 +739,10 @@ Partial Public Class frmMain
             ' the corresponding channel is selected (if this field is not chosen
             ' generate a dialog and show that it is necessary to choose a channel)
 
-            If rw.ResponseChannel >= 0 AndAlso rw.ResponseChannel <= 32 AndAlso rw.SensorRow IsNot Nothing AndAlso rw.SensorRow.ProfileRow.OrgByteRow.NumberOfDB <> 0 Then
+            If rw.ResponseChannel >= 0 AndAlso rw.ResponseChannel <= If(Version = FW_VERSION.Rx64, 64, 32) AndAlso rw.SensorRow IsNot Nothing AndAlso rw.SensorRow.ProfileRow.OrgByteRow.NumberOfDB <> 0 Then
                 ' AndAlso short-circuits, so ProfileRow is only touched when SensorRow is set. The
-                ' channel must be in 0..32 and the profile must have a non-zero NumberOfDB for the
-                ' row to be marked unsent.
+                ' channel must be in 0..32 (0..64 on Rx64) and the profile must have a non-zero
+                ' NumberOfDB for the row to be marked unsent.
                 rw.IsConfSend = False
                 DGVRecValChang = True
             ElseIf rw.ResponseChannel > 0 Then
