@@ -51,7 +51,7 @@ Partial Public Class frmTeachIn
 
     Private Sub frmTeachIn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Size = New Size(286, 205)
+        Size = New Size(276, 205)
         tlpOK.Location = New Point(12, 130)
         grpTeach.Size = New Size(249, 93)
 
@@ -60,8 +60,14 @@ Partial Public Class frmTeachIn
     Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         If (base.IsHexString(tbEnID.Text)) Then
 
-            ' Throws OverflowException for more than 16 hex digits, before DialogResult is set.
-            Dim value As UInt64 = Convert.ToUInt64(tbEnID.Text, 16)
+            ' An ID too large for 64 bits is rejected, before DialogResult is set.
+            Dim value As UInt64
+            Try
+                value = Convert.ToUInt64(tbEnID.Text, 16)
+            Catch ex As OverflowException
+                MessageBox.Show("False ID")
+                Exit Sub
+            End Try
 
             ' The text is stored as typed, so leading zeros and letter case are kept.
             EnOceanID = tbEnID.Text
