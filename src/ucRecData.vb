@@ -72,4 +72,9 @@ Public Class ucRecData
         lblRSSI.Text = RSSI
     End Sub
 
+    Private Sub ucRecData_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
+        ' Clearing the WithEvents field detaches the DataReady and InfoReady handlers from the register.
+        _recRegister = Nothing
+    End Sub
+
 End Class
