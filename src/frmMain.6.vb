@@ -115,7 +115,7 @@ Partial Public Class frmMain
         Using openFileDialog As OpenFileDialog = New OpenFileDialog
             With openFileDialog
                 .Filter = ("XML-files (*.xml) | *.xml")
-                .InitialDirectory = (Path.Combine(Environment.CurrentDirectory, "User"))
+                .InitialDirectory = (Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "User"))
                 .DefaultExt = ("xml")
                 .AddExtension = (True)
             End With
@@ -276,7 +276,7 @@ Partial Public Class frmMain
         Using openFileDialog As SaveFileDialog = New SaveFileDialog
             With openFileDialog
                 .Filter = ("XML-files (*.xml) | *.xml")
-                .InitialDirectory = (Path.Combine(Environment.CurrentDirectory, "User"))
+                .InitialDirectory = (Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "User"))
                 .DefaultExt = ("xml")
                 .AddExtension = (True)
             End With
@@ -334,7 +334,7 @@ Partial Public Class frmMain
             Using safeFileDialog As SaveFileDialog = New SaveFileDialog
                 With safeFileDialog
                     .Filter = ("Excel-files (*.xlsx) | *.xlsx")
-                    .InitialDirectory = (Path.Combine(Environment.CurrentDirectory, "UserLog"))
+                    .InitialDirectory = (Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "UserLog"))
                     .FileName = fileNameLog + "_Log"
                     .DefaultExt = ("xlsx")
                     .AddExtension = (True)
@@ -342,7 +342,7 @@ Partial Public Class frmMain
                 If safeFileDialog.ShowDialog() = DialogResult.OK Then
 
                     pathLogFile = safeFileDialog.FileName
-                    Dim fiTemplate As New FileInfo(Environment.CurrentDirectory & "\Log\LogTemplate.xlsx")
+                    Dim fiTemplate As New FileInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Log", "LogTemplate.xlsx"))
                     Dim flLog As New FileInfo(pathLogFile)
                     Try
                         ' The new file is created from the template and saved immediately, so
