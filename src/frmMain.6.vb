@@ -776,9 +776,10 @@ Partial Public Class frmMain
             ' Set the IsConfSend property to false, only if the sensor is chosen and
             ' the corresponding channel is selected (if this field is not chosen
             ' generate a dialog and show that it is necessary to choose a channel)
-            If rw.RecChannelToLRN >= 0 AndAlso rw.RecChannelToLRN <= 32 AndAlso rw.SimulSensorRow IsNot Nothing AndAlso rw.SimulSensorRow.ProfileRow.OrgByteRow.NumberOfDB <> 0 Then
-                ' Same rule as the receive grid: RecChannelToLRN in 0..32 and a simulated sensor
-                ' profile with non-zero NumberOfDB. Otherwise a positive channel is reset to 0.
+            If rw.RecChannelToLRN >= 0 AndAlso rw.RecChannelToLRN <= If(Version = FW_VERSION.Rx64, 64, 32) AndAlso rw.SimulSensorRow IsNot Nothing AndAlso rw.SimulSensorRow.ProfileRow.OrgByteRow.NumberOfDB <> 0 Then
+                ' Same rule as the receive grid: RecChannelToLRN in 0..32 (0..64 on Rx64) and a
+                ' simulated sensor profile with non-zero NumberOfDB. Otherwise a positive channel
+                ' is reset to 0.
                 rw.IsConfSend = False
                 DGVSendValChang = True
             ElseIf rw.RecChannelToLRN > 0 Then
