@@ -61,4 +61,9 @@ Public Class ucActData
         lblRSSI.Text = RSSI
     End Sub
 
+    Private Sub ucActData_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
+        ' Clearing the WithEvents field detaches the DataReady and InfoReady handlers from the register.
+        _actRegister = Nothing
+    End Sub
+
 End Class
