@@ -9,10 +9,11 @@ Public Class frmID
         Dim OffsetMin As Long = &HFF800000L
         Dim OffsetMax As Long = &HFFFFFF80L
         If IsHexString(tbID.Text) Then
-            Dim neuID As ULong = Convert.ToUInt64(tbID.Text, 16)
+            Dim neuID As ULong
 
-            ' Accepts FF800000 to FFFFFF80 hex inclusive. Otherwise the dialog stays open.
-            If neuID >= OffsetMin AndAlso neuID <= OffsetMax Then
+            ' Accepts FF800000 to FFFFFF80 hex inclusive. Otherwise the dialog stays open, also for
+            ' an ID too long for 64 bits, which does not parse.
+            If ULong.TryParse(tbID.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, neuID) AndAlso neuID >= OffsetMin AndAlso neuID <= OffsetMax Then
                 Me.IDOK = True
                 Me.ID = neuID
                 Me.Close()
