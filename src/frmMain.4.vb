@@ -75,6 +75,9 @@ Partial Public Class frmMain
             ' One read-only box is created per data byte. lstSendTB keeps the same order as the
             ' panel so SetTBData can fill the boxes by position.
             flpSend.Controls.Clear()
+            For Each oldTB In lstSendTB
+                oldTB.Dispose()
+            Next
             lstSendTB.Clear()
 
             Dim i As Integer
