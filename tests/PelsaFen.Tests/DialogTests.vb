@@ -61,6 +61,7 @@ Public Class DialogTests
     <InlineData("FF7FFFFF", False)>
     <InlineData("FFFFFF81", False)>
     <InlineData("FF80000G", False)>
+    <InlineData("1FF800000FF800000", False)>
     Public Sub IdOk_AcceptsOnlyFF800000ToFFFFFF80(text As String, accepted As Boolean)
         Using f As New frmID(5)
             f.Show()
@@ -72,7 +73,7 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub TeachIn_StatusFollowsRadiosAndSmartAck_OkRefusesNonHexId()
+    Public Sub TeachIn_StatusFollowsRadiosAndSmartAck_OkRefusesNonHexAndTooLongId()
         Using f As New frmTeachIn("0180A0B1", True)
             f.Show()
             Dim smart = f.ckbSmartAck
@@ -94,6 +95,9 @@ Public Class DialogTests
             Assert.Equal(1, MainHarness.Answering(Of Form)(Sub() f.btOK.PerformClick()))
             Assert.NotEqual(DialogResult.OK, f.DialogResult)
             Assert.Equal("0180A0B1", f.EnOceanID)
+            f.tbEnID.Text = "10180A0B10180A0B1"
+            Assert.Equal(1, MainHarness.Answering(Of Form)(Sub() f.btOK.PerformClick()))
+            Assert.NotEqual(DialogResult.OK, f.DialogResult)
         End Using
     End Sub
 
@@ -148,6 +152,18 @@ Public Class DialogTests
                 End While
                 sched.StoppMB()
                 Assert.True(f.IsDisposed)
+            End Using
+            ' Empty raised before the form is shown closes it once it is.
+            Dim emptied As New Threading.ManualResetEventSlim
+            Dim early As New ModbusScheduler.ModbusScheduler(New Dictionary(Of Integer, mbDevice), True, port)
+            AddHandler early.Empty, Sub(s, e) emptied.Set()
+            Using f As New frmWait(early)
+                early.StartMB()
+                early.Add(New ModbusScheduler.Transaction(ModbusScheduler.MB_COMMAND.READ_REGISTERS, 1, 0, 1, Nothing, Nothing, Nothing))
+                Assert.True(emptied.Wait(10000))
+                f.Show()
+                Assert.True(MainHarness.WaitFor(Function() f.IsDisposed))
+                early.StoppMB()
             End Using
         End Using
     End Sub

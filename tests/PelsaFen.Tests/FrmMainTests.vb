@@ -216,7 +216,36 @@ Public Class FrmMainTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Start_FromAnotherWorkingDirectory_FindsTheProfileDatabaseBesideTheProgram()
+        Environment.CurrentDirectory = Path.GetTempPath()
+        Try
+            Using f As New frmMain
+                Assert.Equal(32, f.DtsPelsaFen.ReceiveChannel.Count)
+            End Using
+        Finally
+            Environment.CurrentDirectory = Here
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub InitCom_OnAMissingPort_ShowsTheErrorAndStaysClosed()
+        Using h As New MainHarness
+            Assert.Equal(1, MainHarness.Answering(Of Form)(Sub() h.Call("OpenCOM", New clModbus("/dev/ttyUSB99", 19200, IO.Ports.Parity.Even, True, 1))))
+            Assert.False(h.Field(Of Boolean)("IsOpen"))
+            Assert.Null(h.Field(Of ModbusScheduler.ModbusScheduler)("ModbusSchedule"))
+        End Using
+    End Sub
+
     ' ---- Rules ----
+
+    <Fact>
+    Public Sub FirmwareWithoutSmartAck_TakesSmartAckFromEveryChannel()
+        Using h As New MainHarness
+            h.Call("CheckVersion", SensorInfo.FW_VERSION.ACT_WITHOUT_SMART)
+            Assert.All(h.Main.DtsPelsaFen.ReceiveChannel, Sub(r) Assert.False(r.SmartAckAvail))
+        End Using
+    End Sub
 
     <Fact>
     Public Sub FirmwareClass_Rx64GivesSixtyFourChannelsWithoutActuators_ActGivesThirtyTwoBack()
@@ -280,6 +309,19 @@ Public Class FrmMainTests
                     Dim ws = xl.Workbook.Worksheets(1)
                     Assert.Equal({"1", "2", "3", ""}, Enumerable.Range(2, 4).Select(Function(r) CStr(ws.Cells(r, 3).Value) & "").ToArray())
                     Assert.Equal("118", CStr(ws.Cells(4, 13).Value))
+                End Using
+                ' A save that fails (the workbook made immutable, as when another program holds it)
+                ' keeps its entry for the next one.
+                queue.Add(New Data.LogData("Receive", Now, 4, 0, "0180A1B2", "00B", 67, "A5", "02", "05", 0, New List(Of Byte) From {8, &H76}))
+                Process.Start("chattr", "+i " & file).WaitForExit()
+                Try
+                    Assert.Equal(1, MainHarness.Answering(Of Form)(Sub() Assert.False(CBool(h.Call("WriteLog")))))
+                Finally
+                    Process.Start("chattr", "-i " & file).WaitForExit()
+                End Try
+                Assert.True(CBool(h.Call("WriteLog")))
+                Using xl As New OfficeOpenXml.ExcelPackage(New FileInfo(file))
+                    Assert.Equal("4", CStr(xl.Workbook.Worksheets(1).Cells(5, 3).Value))
                 End Using
             Finally
                 IO.File.Delete(file)
