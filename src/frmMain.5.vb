@@ -198,7 +198,7 @@ Partial Public Class frmMain
 
   End Sub
 
-  Private Sub splSend_Panel2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) _
+  Private Sub splSend_Enter(ByVal sender As Object, ByVal e As System.EventArgs) _
   Handles splSend.Enter
 
     For Each tb As TextBox In lstSendTB

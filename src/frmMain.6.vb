@@ -413,7 +413,7 @@ Partial Public Class frmMain
     ''' </summary>
     ''' <param name="sender">sender object</param>
     ''' <param name="e">event argument</param>
-    Private Sub btTeachInRec_Click(sender As Object, e As EventArgs) _
+    Private Sub btWriteConfRec_Click(sender As Object, e As EventArgs) _
         Handles btWriteConfRec.Click
         ' the current row in grid
         Dim rcRow As ReceiveChannelRow = ReceiveChannelBindingSource.At(Of ReceiveChannelRow)()
@@ -603,7 +603,7 @@ Partial Public Class frmMain
     ''' </summary>
     ''' <param name="sender">sender</param>
     ''' <param name="e">Event argument</param>
-    Private Sub TabControl1_TabIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         ' While logging, polling belongs to the log session and is left running. Otherwise polling
         ' of the previously selected rows (rwRecChanOld, rwActChanOld) is stopped before the tab
         ' changes.
@@ -795,7 +795,7 @@ Partial Public Class frmMain
     ''' </summary>
     ''' <param name="sender">sender object</param>
     ''' <param name="e">event argument</param>
-    Private Sub ReceiveChannelDataGridView_KeyPress(sender As Object, e As KeyEventArgs) Handles ReceiveChannelDataGridView.KeyUp
+    Private Sub ReceiveChannelDataGridView_KeyUp(sender As Object, e As KeyEventArgs) Handles ReceiveChannelDataGridView.KeyUp
         If e.KeyData = Keys.Enter Then
             e.Handled = True
             ' NotChangeRecBS is set before the move so the binding source handler can tell this
@@ -810,7 +810,7 @@ Partial Public Class frmMain
     ''' </summary>
     ''' <param name="sender">sender object</param>
     ''' <param name="e">event argument</param>
-    Private Sub SendChannelDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles SendChannelDataGridView.KeyUp
+    Private Sub SendChannelDataGridView_KeyUp(sender As Object, e As KeyEventArgs) Handles SendChannelDataGridView.KeyUp
         If e.KeyData = Keys.Enter Then
             e.Handled = True
             ' Same as the receive grid: the flag is set first, then the move caused by Enter is
