@@ -95,14 +95,14 @@ Partial Public Class frmMain
     End If
 
     ' Number of data bytes the manual entry dialog asks for.
-    Dim intLenght As UShort = rwChan.SimulSensorRow.NumberOfBytes
+    Dim intLength As UShort = rwChan.SimulSensorRow.NumberOfBytes
 
     Select Case True
 
 
       Case sender Is btSendManual
 
-        Using frm As New frmData(intLenght)
+        Using frm As New frmData(intLength)
 
           If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
@@ -283,21 +283,21 @@ Partial Public Class frmMain
 
         End If
 
-        Dim lstFunkcBytes As IEnumerable(Of dtsPelsaFen.FuncByteRow) = dtsPelsaFen.FuncByte.Where(Function(dr As dtsPelsaFen.FuncByteRow) _
+        Dim lstFuncBytes As IEnumerable(Of dtsPelsaFen.FuncByteRow) = dtsPelsaFen.FuncByte.Where(Function(dr As dtsPelsaFen.FuncByteRow) _
                                                                                    dr.FuncByteValue = e.prof.Func And dr.OrgByteRow.OrgByteValue = e.prof.Org)
 
-        Dim rwFunktBytes As dtsPelsaFen.FuncByteRow
-        If lstFunkcBytes.Count > 0 Then
+        Dim rwFuncByte As dtsPelsaFen.FuncByteRow
+        If lstFuncBytes.Count > 0 Then
 
-          rwFunktBytes = lstFunkcBytes(0)
+          rwFuncByte = lstFuncBytes(0)
 
         Else
 
-          rwFunktBytes = dtsPelsaFen.FuncByte.AddFuncByteRow(rwOrgByte, e.prof.Func, "")
+          rwFuncByte = dtsPelsaFen.FuncByte.AddFuncByteRow(rwOrgByte, e.prof.Func, "")
 
         End If
 
-        Dim rwRecProf As dtsPelsaFen.ProfileRow = dtsPelsaFen.Profile.AddProfileRow(rwOrgByte, rwFunktBytes, e.prof.Type, "", False, False)
+        Dim rwRecProf As dtsPelsaFen.ProfileRow = dtsPelsaFen.Profile.AddProfileRow(rwOrgByte, rwFuncByte, e.prof.Type, "", False, False)
 
         ' True here, False above, tells AddSensor whether the profile row was just created.
         AddSensor(rwChan, rwRecProf, True, False)
@@ -361,8 +361,8 @@ Partial Public Class frmMain
 
         Dim rwOrgByte As dtsPelsaFen.OrgByteRow = dtsPelsaFen.OrgByte.AddOrgByteRow(e.prof.Org, "", shrNumDB, blnLearnNo)
 
-        Dim rwFunktBytes As dtsPelsaFen.FuncByteRow = dtsPelsaFen.FuncByte.AddFuncByteRow(rwOrgByte, e.prof.Func, "")
-        Dim rwProgProfil As dtsPelsaFen.ProfileRow = dtsPelsaFen.Profile.AddProfileRow(rwOrgByte, rwFunktBytes, e.prof.Type, "", False, False)
+        Dim rwFuncByte As dtsPelsaFen.FuncByteRow = dtsPelsaFen.FuncByte.AddFuncByteRow(rwOrgByte, e.prof.Func, "")
+        Dim rwProgProfil As dtsPelsaFen.ProfileRow = dtsPelsaFen.Profile.AddProfileRow(rwOrgByte, rwFuncByte, e.prof.Type, "", False, False)
 
         AddTrans(rwChan, rwProgProfil, True)
 
@@ -421,9 +421,9 @@ Partial Public Class frmMain
   Private Sub HandleRecDataReady(ByVal e As DataArgs)
 
     Dim rwChan As dtsPelsaFen.ReceiveChannelRow = dtsPelsaFen.ReceiveChannel.Where(Function(dr As dtsPelsaFen.ReceiveChannelRow) dr.ChanID = e.ChanID)(0)
-    Dim rwAct As dtsPelsaFen.ReceiveChannelRow = ReceiveChannelBindingSource.At(Of dtsPelsaFen.ReceiveChannelRow)()
+    Dim rwRec As dtsPelsaFen.ReceiveChannelRow = ReceiveChannelBindingSource.At(Of dtsPelsaFen.ReceiveChannelRow)()
 
-    If rwAct.ChanID = e.ChanID Then
+    If rwRec.ChanID = e.ChanID Then
 
       UpdateValues(DEVICE.SENSOR)
       ResetSensBind()
@@ -431,7 +431,7 @@ Partial Public Class frmMain
       ' The sensor display is only redrawn while Panel2 is hidden.
       If Not splSensData.Panel2.Visible Then
 
-        UpdateSensorDisplay(rwAct)
+        UpdateSensorDisplay(rwRec)
 
       End If
 

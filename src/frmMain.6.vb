@@ -19,7 +19,7 @@ Partial Public Class frmMain
     Private Function WriteLog() As Boolean
         Dim fiLogFile As New FileInfo(pathLogFile)
         Dim worksheet As ExcelWorksheet
-        Dim startCellRow, i As Integer
+        Dim entryCount, i As Integer
         Dim data As Data.LogData
         Dim iDataIndex As Integer
         Try
@@ -28,11 +28,11 @@ Partial Public Class frmMain
                 Using a = worksheet.Cells("A2")
                     ' The count is taken once, so the loop reads exactly that many entries.
                     ' Entries queued after this point wait for the next call.
-                    startCellRow = lstLogData.Count
+                    entryCount = lstLogData.Count
                     ' Rows are offset from A2 by LogIndex, so each write appends below the
                     ' previous one and row 1 is never written. Example: LogIndex 5 with 3 queued
                     ' entries fills offsets 5 to 7 (sheet rows 7 to 9), and LogIndex becomes 8.
-                    For i = LogIndex To startCellRow + LogIndex - 1
+                    For i = LogIndex To entryCount + LogIndex - 1
                         data = lstLogData.ElementAt(i - LogIndex)
                         a.Offset(i, 0).Value = data.TimeStamp.ToString
                         a.Offset(i, 1).Value = data.ChanTyp
@@ -57,10 +57,10 @@ Partial Public Class frmMain
                 ' If Save fails, False is returned and those entries stay in the queue.
                 Try
                     excel.Save()
-                    For i = 1 To startCellRow
+                    For i = 1 To entryCount
                         lstLogData.Dequeue()
                     Next
-                    LogIndex += startCellRow
+                    LogIndex += entryCount
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     Return False
@@ -273,15 +273,15 @@ Partial Public Class frmMain
     ''' <param name="sender">sender object</param>
     ''' <param name="e">event argument</param>
     Private Sub SaveConfigurationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveConfigurationToolStripMenuItem.Click
-        Using openFileDialog As SaveFileDialog = New SaveFileDialog
-            With openFileDialog
+        Using saveFileDialog As SaveFileDialog = New SaveFileDialog
+            With saveFileDialog
                 .Filter = ("XML-files (*.xml) | *.xml")
                 .InitialDirectory = (Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "User"))
                 .DefaultExt = ("xml")
                 .AddExtension = (True)
             End With
             ' The whole data set is written as XML. Cancelling writes nothing.
-            If (openFileDialog.ShowDialog() = DialogResult.OK) Then DtsPelsaFen.WriteXml(openFileDialog.FileName())
+            If (saveFileDialog.ShowDialog() = DialogResult.OK) Then DtsPelsaFen.WriteXml(saveFileDialog.FileName())
         End Using
     End Sub
 
@@ -331,17 +331,17 @@ Partial Public Class frmMain
             ' Month and day are not zero-padded, so month 1 day 12 and month 11 day 2 both yield
             ' the same "112" ending. This is only the suggested file name.
             Dim fileNameLog As String = Now.Year.ToString & Now.Month.ToString & Now.Day.ToString
-            Using safeFileDialog As SaveFileDialog = New SaveFileDialog
-                With safeFileDialog
+            Using saveFileDialog As SaveFileDialog = New SaveFileDialog
+                With saveFileDialog
                     .Filter = ("Excel-files (*.xlsx) | *.xlsx")
                     .InitialDirectory = (Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "UserLog"))
                     .FileName = fileNameLog + "_Log"
                     .DefaultExt = ("xlsx")
                     .AddExtension = (True)
                 End With
-                If safeFileDialog.ShowDialog() = DialogResult.OK Then
+                If saveFileDialog.ShowDialog() = DialogResult.OK Then
 
-                    pathLogFile = safeFileDialog.FileName
+                    pathLogFile = saveFileDialog.FileName
                     Dim fiTemplate As New FileInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Log", "LogTemplate.xlsx"))
                     Dim flLog As New FileInfo(pathLogFile)
                     Try
@@ -479,16 +479,15 @@ Partial Public Class frmMain
     Private Sub btReadOnce_Click(sender As Object, e As EventArgs) Handles btReadOnce.Click
         ' Show attention if first time
 
-        Dim shouldNotRead As Boolean = True
-        ' Despite its name, shouldNotRead True means the read goes ahead. Cancelling the dialog
-        ' sets it False. Unlike Read all, OK here does not clear IsLoad, so the dialog returns on
-        ' every click.
+        Dim shouldRead As Boolean = True
+        ' Cancelling the dialog sets shouldRead False. Unlike Read all, OK here does not clear
+        ' IsLoad, so the dialog returns on every click.
         If IsLoad Then
             Using attention As frmAttention = New frmAttention(True)
-                If (attention.ShowDialog(Me) <> DialogResult.OK) Then shouldNotRead = False
+                If (attention.ShowDialog(Me) <> DialogResult.OK) Then shouldRead = False
             End Using
         End If
-        If shouldNotRead Then
+        If shouldRead Then
             Dim rcRow As ReceiveChannelRow = ReceiveChannelBindingSource.At(Of ReceiveChannelRow)()
             lstRecChnData(rcRow.ChanID - 1).Register.Read()
         End If
@@ -501,14 +500,14 @@ Partial Public Class frmMain
     ''' <param name="e">event argument</param>
     Private Sub ReadOnceAct_Click(sender As Object, e As EventArgs) Handles btReadOnceAct.Click
         ' Show attention if first time
-        Dim shouldNotRead As Boolean = True
-        ' Same inverted flag as the receive tab: True means read. IsLoad is left set on OK.
+        Dim shouldRead As Boolean = True
+        ' As on the receive tab, IsLoad is left set on OK.
         If IsLoad Then
             Using attention As frmAttention = New frmAttention(True)
-                If (attention.ShowDialog(Me) <> DialogResult.OK) Then shouldNotRead = False
+                If (attention.ShowDialog(Me) <> DialogResult.OK) Then shouldRead = False
             End Using
         End If
-        If shouldNotRead Then
+        If shouldRead Then
             Dim rcActRow As ActuatorChannelRow = ActuatorChannelBindingSource.At(Of ActuatorChannelRow)()
             lstActChnData(rcActRow.ChanID - 1).Register.Read()
         End If

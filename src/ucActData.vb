@@ -30,7 +30,7 @@ Public Class ucActData
     ''' </summary>
     Private Sub DataReady(ByVal sender As Object, ByVal e As SensorInfo.DataArgs) Handles _actRegister.DataReady
         If Me.IsHandleCreated AndAlso Not Me.IsDisposed Then
-            Me.BeginInvoke(Sub() SetData(e.ChanID.ToString, e.sInfo.RecevingTime.ToString, e.sInfo.EnOceanID.ToString("X8"), e.sInfo.Manufacturer.ToString, e.prof.Org, e.prof.Func, e.prof.Type, (e.sInfo.TemperatureAct / 10).ToString("0.0"), FlagsText(e.Data)))
+            Me.BeginInvoke(Sub() SetData(e.ChanID.ToString, e.sInfo.ReceivingTime.ToString, e.sInfo.EnOceanID.ToString("X8"), e.sInfo.Manufacturer.ToString, e.prof.Org, e.prof.Func, e.prof.Type, (e.sInfo.TemperatureAct / 10).ToString("0.0"), FlagsText(e.Data)))
         End If
     End Sub
 

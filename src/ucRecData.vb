@@ -22,7 +22,7 @@ Public Class ucRecData
         ' BeginInvoke needs a window handle, so readings arriving before it exists or after
         ' disposal are dropped; the update itself runs on the UI thread.
         If Me.IsHandleCreated AndAlso Not Me.IsDisposed Then
-            Me.BeginInvoke(Sub() SetData(e.ChanID.ToString, e.sInfo.RecevingTime.ToString, e.sInfo.EnOceanID.ToString("X8"), e.sInfo.Manufacturer.ToString, e.prof.Org, e.prof.Func, e.prof.Type, e.StatusByte.ToString("X2"), e.Data))
+            Me.BeginInvoke(Sub() SetData(e.ChanID.ToString, e.sInfo.ReceivingTime.ToString, e.sInfo.EnOceanID.ToString("X8"), e.sInfo.Manufacturer.ToString, e.prof.Org, e.prof.Func, e.prof.Type, e.StatusByte.ToString("X2"), e.Data))
         End If
     End Sub
 

@@ -107,14 +107,14 @@ Namespace SensorInfo
 
         Property Manufacturer As String
         Property EnOceanID As UInteger
-        Property RecevingTime As UInt16
+        Property ReceivingTime As UInt16
         Property TemperatureAct As UInt16
 
 
         Public Sub New(ByVal man As String, ByVal enocID As UInteger, ByVal recTime As UInt16, ByVal temp As UInt16)
             Manufacturer = man
             EnOceanID = enocID
-            RecevingTime = recTime
+            ReceivingTime = recTime
             TemperatureAct = temp
 
         End Sub
