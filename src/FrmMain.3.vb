@@ -559,12 +559,11 @@ Partial Public Class frmMain
         lstRecTB.Clear()
 
         For i As Integer = 0 To DataLen - 1
-            Dim rTB As New TextBox
-            rTB.Margin = New Padding(0, 3, 1, 3)
-            rTB.Size = New Size(20, 17)
-            rTB.Dock = DockStyle.Left
-            rTB.ReadOnly = True
-            Dim tb = rTB
+            Dim tb As New TextBox
+            tb.Margin = New Padding(0, 3, 1, 3)
+            tb.Size = New Size(20, 17)
+            tb.Dock = DockStyle.Left
+            tb.ReadOnly = True
             flpRec.Controls.Add(tb)
             lstRecTB.Add(tb)
 

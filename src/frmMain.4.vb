@@ -598,20 +598,18 @@ Partial Public Class frmMain
         lstucRecValue.Clear()
         'add user controls to the panel
         Dim rwValObj As Object
-        Dim rwVal As ucRecValue
         For Each rwValObj In ValueBindingSource
             Dim UC As New ucRecValue
             UC.Dock = DockStyle.Top
-            rwVal = UC
 
             ' data source-main
-            rwVal.srcMain.DataSource = DtsPelsaFen
+            UC.srcMain.DataSource = DtsPelsaFen
             ' A view of the one value row, before the control is placed: its columns are the
             ' properties the control's bindings look for when it is created.
-            rwVal.ValueBindingSource.DataSource = New DataView(DtsPelsaFen.Value)
-            BindingSourceX.FilterX(rwVal.ValueBindingSource, "ValueID=?", rwValObj("ValueID"))
-            lstucRecValue.Add(rwVal)
-            flowPanel.Controls.Add(rwVal)
+            UC.ValueBindingSource.DataSource = New DataView(DtsPelsaFen.Value)
+            BindingSourceX.FilterX(UC.ValueBindingSource, "ValueID=?", rwValObj("ValueID"))
+            lstucRecValue.Add(UC)
+            flowPanel.Controls.Add(UC)
         Next rwValObj
 
         flowPanel.ResumeLayout()
@@ -636,9 +634,8 @@ Partial Public Class frmMain
         'add user controls to the panel
         Dim rwVal As dtsPelsaFen.ValueRow
         For i As Integer = 0 To ValueBindingSourceSim.Count - 1
-            Dim UCin As New ucSendValue(Value)
-            UCin.Dock = DockStyle.Top
-            Dim UC As ucSendValue = UCin
+            Dim UC As New ucSendValue(Value)
+            UC.Dock = DockStyle.Top
 
             ' data source-main
             UC.srcMain.DataSource = DtsPelsaFen

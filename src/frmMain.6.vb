@@ -663,10 +663,8 @@ Partial Public Class frmMain
     ''' <param name="sender">sender object</param>
     ''' <param name="e">event argument</param>
     Private Sub btShowAll_Click(sender As Object, e As EventArgs) Handles btShowAll.Click, btShowAllAct.Click
-        Dim ShowSend As Boolean = True
-        ' Select Case True idiom: the first Case whose expression evaluates to True runs. ShowSend
-        ' is only the constant being matched.
-        Select Case ShowSend
+        ' Select Case True idiom: the first Case whose expression evaluates to True runs.
+        Select Case True
             Case sender Is btShowAll
                 Dim rcRow As ReceiveChannelRow = ReceiveChannelBindingSource.At(Of ReceiveChannelRow)()
                 If lstRecChnData(rcRow.ChanID - 1).Register.Polling Then

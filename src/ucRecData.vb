@@ -53,9 +53,8 @@ Public Class ucRecData
                 End While
                 For Each b As Byte In Data
                     Dim lb As New Label With {.Margin = New Padding(1, 0, 0, 0), .Size = New System.Drawing.Size(20, 17), .Text = b.ToString("X2")}
-                    Dim l As Label = lb
-                    .Controls.Add(l)
-                    lst.Add(l)
+                    .Controls.Add(lb)
+                    lst.Add(lb)
                 Next
                 .ResumeLayout()
             End With

@@ -22,11 +22,9 @@ Public Class ReceiveChannelData
     End Sub
 
     Private Sub DataValidate(ByVal sender As Object, ByVal dataArg As DataArgs)
-        Dim b As Boolean
         ' Each incoming telegram replaces the data list.
         Data = dataArg.Data
-        b = IsDataValid(dataArg.prof.Org)
-        If b Then
+        If IsDataValid(dataArg.prof.Org) Then
             ' The status byte is taken only from valid telegrams and is set before logging, so the
             ' log carries this telegram's status.
             _statusByte.StatusByte = dataArg.StatusByte
