@@ -248,18 +248,18 @@ Partial Public Class ModbusScheduler
     Private Sub RemoveSlID(ByVal slID As Byte)
 
         'remove transaction with dell slave ID from queue
-        Dim qQueryy As IEnumerable(Of Transaction) = From x In Queue Where x.slaveID = slID
+        Dim qQuery As IEnumerable(Of Transaction) = From x In Queue Where x.slaveID = slID
 
         ' Removal is by value, so with equal entries the first match in the list goes each time.
-        For i As Integer = qQueryy.Count - 1 To 0 Step -1
-            Queue.Remove(qQueryy(i))
+        For i As Integer = qQuery.Count - 1 To 0 Step -1
+            Queue.Remove(qQuery(i))
         Next
 
         'remove transaction with dell slave ID from polling queue
-        qQueryy = From x In Pollingqueue Where x.slaveID = slID
+        qQuery = From x In Pollingqueue Where x.slaveID = slID
 
-        For i As Integer = qQueryy.Count - 1 To 0 Step -1
-            Pollingqueue.Remove(qQueryy(i))
+        For i As Integer = qQuery.Count - 1 To 0 Step -1
+            Pollingqueue.Remove(qQuery(i))
         Next
 
     End Sub
