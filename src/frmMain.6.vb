@@ -34,22 +34,22 @@ Partial Public Class frmMain
                     ' entries fills offsets 5 to 7 (sheet rows 7 to 9), and LogIndex becomes 8.
                     For i = LogIndex To entryCount + LogIndex - 1
                         data = lstLogData.ElementAt(i - LogIndex)
-                        a.Offset(i, 0).Value = data.TimeStamp.ToString
-                        a.Offset(i, 1).Value = data.ChanTyp
-                        a.Offset(i, 2).Value = data.ChanID
-                        a.Offset(i, 3).Value = data.ReceivingTime
-                        a.Offset(i, 4).Value = data.EnOceanID
-                        a.Offset(i, 5).Value = data.Manu
-                        a.Offset(i, 6).Value = data.RSSI
-                        a.Offset(i, 7).Value = data.Org
-                        a.Offset(i, 8).Value = data.Func
-                        a.Offset(i, 9).Value = data.Type
-                        a.Offset(i, 10).Value = data.StatusByte
+                        a.Offset(i, LOGDATA_EX.TIMESTAMP).Value = data.TimeStamp.ToString
+                        a.Offset(i, LOGDATA_EX.CHANNEL_TYPE).Value = data.ChanTyp
+                        a.Offset(i, LOGDATA_EX.CHANNEL).Value = data.ChanID
+                        a.Offset(i, LOGDATA_EX.REC_TIME).Value = data.ReceivingTime
+                        a.Offset(i, LOGDATA_EX.ENOC_ID).Value = data.EnOceanID
+                        a.Offset(i, LOGDATA_EX.MANU).Value = data.Manu
+                        a.Offset(i, LOGDATA_EX.RSSI).Value = data.RSSI
+                        a.Offset(i, LOGDATA_EX.ORG).Value = data.Org
+                        a.Offset(i, LOGDATA_EX.FUNC).Value = data.Func
+                        a.Offset(i, LOGDATA_EX.TYPE).Value = data.Type
+                        a.Offset(i, LOGDATA_EX.STATUS_BYTE).Value = data.StatusByte
 
                         ' Data bytes begin at offset 11 (column L) and use as many columns as the
                         ' entry has bytes. Entries of different lengths leave ragged rows.
                         For iDataIndex = 0 To data.Data.Count - 1
-                            a.Offset(i, iDataIndex + 11).Value = data.Data(iDataIndex)
+                            a.Offset(i, iDataIndex + LOGDATA_EX.DATA).Value = data.Data(iDataIndex)
                         Next
                     Next
                 End Using
