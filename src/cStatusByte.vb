@@ -3,8 +3,8 @@
 ''' </summary>
 Public Class cStatusByte
     Private _statusByte As Byte
-    Private Const offsetNU As Byte = &H10
-    Private Const offsetT21 As Byte = &H20
+    Private Const maskNU As Byte = &H10
+    Private Const maskT21 As Byte = &H20
     Private _NU As Boolean
     Private _T21 As Boolean
 
@@ -17,8 +17,8 @@ Public Class cStatusByte
             ' The previous NU is saved before the flags are refreshed. Writing 0x10 and then
             ' 0x00 gives OldNU True and NU False.
             OldNU = _NU
-            _NU = ((_statusByte And offsetNU) <> 0)
-            _T21 = ((_statusByte And offsetT21) <> 0)
+            _NU = ((_statusByte And maskNU) <> 0)
+            _T21 = ((_statusByte And maskT21) <> 0)
         End Set
     End Property
 
@@ -32,9 +32,9 @@ Public Class cStatusByte
             ' This setter changes only the byte. The NU getter and OldNU keep their values
             ' until StatusByte is assigned again.
             If Value = True Then
-                _statusByte = _statusByte Or CByte(offsetNU)
+                _statusByte = _statusByte Or maskNU
             Else
-                _statusByte = _statusByte And Not CByte(offsetNU)
+                _statusByte = _statusByte And Not maskNU
             End If
         End Set
     End Property
@@ -47,9 +47,9 @@ Public Class cStatusByte
         Set(ByVal Value As Boolean)
             ' As with NU, the T21 getter keeps its value until StatusByte is assigned.
             If Value = True Then
-                _statusByte = _statusByte Or CByte(offsetT21)
+                _statusByte = _statusByte Or maskT21
             Else
-                _statusByte = _statusByte And Not CByte(offsetT21)
+                _statusByte = _statusByte And Not maskT21
             End If
         End Set
     End Property
