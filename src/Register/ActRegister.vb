@@ -61,7 +61,7 @@ Public Class ActRegister
         act_reg_addr = start_act_reg + CUShort(20 * CUShort(rwChan.ChanID - 1))
         ' Two info registers per channel, for example ChanID 3 gives 84 + 4 = 88. The learn coil
         ' for ChanID 3 is 34.
-        info_act_reg_addr = start_act_info_reg + CUShort(2 * CUShort(rwChan.ChanID - 1))
+        info_act_reg_addr = start_act_info_reg + CUShort(act_info_reg_length * CUShort(rwChan.ChanID - 1))
         learn_coil_addr = start_act_learn_coil + CUShort(rwChan.ChanID - 1)
 
         _callbackGUI = callbackGUI
@@ -129,7 +129,7 @@ Public Class ActRegister
         data(1) = rwChan.TransceiverRow.ServiceFlagsRow.FlagValue
         ' Offsets 7 and 8 hold the set position and service flags, the same places ActRegResult
         ' reads them from.
-        Write(data, 7)
+        Write(data, ACTUATOR_REG.SET_VALVE_POS)
     End Sub
     Public Sub StopLearn()
         _ModbusScheduler.StoppLearn()
@@ -147,15 +147,15 @@ Public Class ActRegister
 
         s = rwChan.TransceiverRow.ProfileRow.OrgByteRow.OrgByteValue
         ' An empty org, func or type value is written as 0.
-        Data(0) = If(s = "", z, Convert.ToUInt16(s, 16))
+        Data(ACTUATOR_REG.ORG) = If(s = "", z, Convert.ToUInt16(s, 16))
         s = rwChan.TransceiverRow.ProfileRow.FuncByteRow.FuncByteValue
-        Data(1) = If(s = "", z, Convert.ToUInt16(s, 16))
+        Data(ACTUATOR_REG.FUNC) = If(s = "", z, Convert.ToUInt16(s, 16))
         s = rwChan.TransceiverRow.ProfileRow.TypeByteValue
-        Data(2) = If(s = "", z, Convert.ToUInt16(s, 16))
-        Data(3) = Convert.ToUInt16(rwChan.TransceiverRow.ManufacturerRow.ManuValue, 16)
+        Data(ACTUATOR_REG.TYPE) = If(s = "", z, Convert.ToUInt16(s, 16))
+        Data(ACTUATOR_REG.MANUFACTURER) = Convert.ToUInt16(rwChan.TransceiverRow.ManufacturerRow.ManuValue, 16)
         enocID = Convert.ToUInt32(rwChan.TransceiverRow.EnoceanID, 16)
-        Data(4) = (enocID >> 16) And (&HFFFF)
-        Data(5) = (enocID) And (&HFFFF)
+        Data(ACTUATOR_REG.ID_BYTE_2_3) = (enocID >> 16) And (&HFFFF)
+        Data(ACTUATOR_REG.ID_BYTE_0_1) = (enocID) And (&HFFFF)
     End Sub
 
     Public Sub Write(Data() As UInt16, offset As UInt16)
@@ -176,20 +176,20 @@ Public Class ActRegister
         Dim enocID As UInt32
         ' Three hex digits, for example &H2A gives "02A". This must match the ManuValue format or
         ' a new manufacturer row is added.
-        Dim ManuID As String = t.RecBuffer(3).ToString("X3")
+        Dim ManuID As String = t.RecBuffer(ACTUATOR_REG.MANUFACTURER).ToString("X3")
         Dim receivingTime As UInt16
         Dim arg As DataArgs
 
-        enocID = (CUInt(t.RecBuffer(4)) << 16) + t.RecBuffer(5)
-        receivingTime = t.RecBuffer(6)
-        Dim Temperature As UInt16 = t.RecBuffer(10)
+        enocID = (CUInt(t.RecBuffer(ACTUATOR_REG.ID_BYTE_2_3)) << 16) + t.RecBuffer(ACTUATOR_REG.ID_BYTE_0_1)
+        receivingTime = t.RecBuffer(ACTUATOR_REG.REC_TIME_BYTE_01)
+        Dim Temperature As UInt16 = t.RecBuffer(ACTUATOR_REG.READ_VALUE_ACT_TEMP)
 
         Dim OrgByteString As String
         Dim ErrorStatusByte As Integer
         Dim BatteryStatusByte As Integer
         Dim WindowStatusByte As Integer
 
-        OrgByteString = t.RecBuffer(0).ToString("X2")
+        OrgByteString = t.RecBuffer(ACTUATOR_REG.ORG).ToString("X2")
 
         ' An org of "00" means no device is taught. The manufacturer is then left unchanged, and
         ' Profile gets the flag set.
@@ -207,9 +207,9 @@ Public Class ActRegister
 
         rwChan.TransceiverRow.EnoceanID = enocID.ToString("X8")
         rwChan.TransceiverRow.ReceivingTime = receivingTime
-        rwChan.TransceiverRow.SetPosition = t.RecBuffer(7)
+        rwChan.TransceiverRow.SetPosition = t.RecBuffer(ACTUATOR_REG.SET_VALVE_POS)
 
-        Dim eqSF As Func(Of dtsPelsaFen.ServiceFlagsRow, Boolean) = Function(sf) sf.FlagValue = t.RecBuffer(8)
+        Dim eqSF As Func(Of dtsPelsaFen.ServiceFlagsRow, Boolean) = Function(sf) sf.FlagValue = t.RecBuffer(ACTUATOR_REG.SET_SERVICE_FLAGS)
         Dim qrSf = _dts.ServiceFlags.Where(eqSF)
 
         If qrSf.Count > 0 Then
@@ -225,18 +225,18 @@ Public Class ActRegister
         ' The lambda above reads BatteryStatusByte when the query runs, so it sees this value. Bit
         ' 4 is battery, bit 1 window, bit 0 error, for example &H13 gives 1, 1, 1. The status
         ' tables need rows for 0 and 1.
-        BatteryStatusByte = (t.RecBuffer(9) >> 4) And 1
+        BatteryStatusByte = (t.RecBuffer(ACTUATOR_REG.READ_STATUS_FLAGS) >> 4) And 1
         Dim qrBat = _dts.BatteryStatus.Where(eqBat)
         rwChan.TransceiverRow.BatteryStatusRow = qrBat(0)
         '------------------- WindowStatus
         Dim eqWnd As Func(Of dtsPelsaFen.WindowStatusRow, Boolean) = Function(wnd) wnd.WindowStatusValue = WindowStatusByte
 
-        WindowStatusByte = (t.RecBuffer(9) >> 1) And 1
+        WindowStatusByte = (t.RecBuffer(ACTUATOR_REG.READ_STATUS_FLAGS) >> 1) And 1
         Dim qrWnd = _dts.WindowStatus.Where(eqWnd)
         rwChan.TransceiverRow.WindowStatusRow = qrWnd(0)
 
         '---------------------------------------------------
-        ErrorStatusByte = t.RecBuffer(9) And 1
+        ErrorStatusByte = t.RecBuffer(ACTUATOR_REG.READ_STATUS_FLAGS) And 1
         Dim eq As Func(Of dtsPelsaFen.ErrorStatusRow, Boolean) = Function(err) err.ErrorStatusValue = ErrorStatusByte
         Dim qr = _dts.ErrorStatus.Where(eq)
         rwChan.TransceiverRow.ErrorStatusRow = qr(0)
@@ -245,14 +245,14 @@ Public Class ActRegister
 
         ' The same list instance goes into every DataArgs and is cleared on the next result.
         FlagsData.Clear()
-        FlagsData.Add(t.RecBuffer(9))
+        FlagsData.Add(t.RecBuffer(ACTUATOR_REG.READ_STATUS_FLAGS))
 
         Dim funcByteStr As String
         Dim typeByteStr As String
         Dim invProfile As Boolean = False
 
-        funcByteStr = t.RecBuffer(1).ToString("X2")
-        typeByteStr = t.RecBuffer(2).ToString("X2")
+        funcByteStr = t.RecBuffer(ACTUATOR_REG.FUNC).ToString("X2")
+        typeByteStr = t.RecBuffer(ACTUATOR_REG.TYPE).ToString("X2")
 
         ' The profile is flagged invalid if org, func or type differs. The comparison is between
         ' two-digit uppercase hex strings.
@@ -283,9 +283,9 @@ Public Class ActRegister
         If t.RecBuffer.Count < 2 Then
             Return
         End If
-        Dim telCount As UInt16 = t.RecBuffer(0)
+        Dim telCount As UInt16 = t.RecBuffer(ACT_INFO_REG.NUMBER_AVAIL_TELEGRAMS)
         ' The register holds the magnitude, for example 72 gives -72.
-        Dim rss As Integer = -t.RecBuffer(1)
+        Dim rss As Integer = -t.RecBuffer(ACT_INFO_REG.RSSI_LEVEL)
 
         Dim Info = New RecInfoArgs(telCount, rss)
 
@@ -333,7 +333,7 @@ Public Class ActRegister
     Private Sub GetWriteIDTransaction(Data() As UInt16)
         Dim mbDev = _dictDevice.Item(0)
         If mbDev Is Nothing Then Return
-        WriteActRegTr = New Transaction(MB_COMMAND.WRITE_MULT_REGISTER, mbDev.slaveID, act_reg_addr + 4, Data.Length, Data, Nothing, Nothing)
+        WriteActRegTr = New Transaction(MB_COMMAND.WRITE_MULT_REGISTER, mbDev.slaveID, act_reg_addr + ACTUATOR_REG.ID_BYTE_2_3, Data.Length, Data, Nothing, Nothing)
 
     End Sub
 

@@ -78,7 +78,7 @@ Namespace Register
             myData(1) = _rwInfo.MinResponseTime
             myData(2) = If(_rwInfo.ResetRXCoilNecessary, 1, 0)
 
-            GetWriteTransaction(myData, 15)
+            GetWriteTransaction(myData, INFO_REGISTER.REPEATER)
             _ModbusScheduler.Add(WriteTr)
         End Sub
 
@@ -86,14 +86,14 @@ Namespace Register
             Dim mydata(3) As UShort
             Dim basehigh As ULong
             Dim baselow As ULong
-            Dim bytedevide As UInteger = &HFFFF
+            Dim wordMask As UInteger = &HFFFF
             Dim byteBit As Byte = &HFF
 
             ' Splits the 32-bit BaseID into four registers holding one byte each, high byte first.
             ' For example, &HFF801234 becomes &HFF, &H80, &H12, &H34. InfoResult puts registers 8
             ' to 11 back together the same way.
-            basehigh = (_rwInfo.BaseID >> 16) And bytedevide
-            baselow = (_rwInfo.BaseID) And bytedevide
+            basehigh = (_rwInfo.BaseID >> 16) And wordMask
+            baselow = (_rwInfo.BaseID) And wordMask
 
             mydata(0) = (basehigh >> 8) And byteBit
             mydata(1) = (basehigh) And byteBit
@@ -118,11 +118,11 @@ Namespace Register
             Dim fw As FW_VERSION
 
             'Firmware Version high
-            If ((t.RecBuffer(0) <= 7)) Then
+            If ((t.RecBuffer(INFO_REGISTER.FIRMWARE) <= 7)) Then
                 fw = FW_VERSION.OLD
-            ElseIf ((t.RecBuffer(0) < &H3300)) Then
+            ElseIf ((t.RecBuffer(INFO_REGISTER.FIRMWARE) < &H3300)) Then
                 fw = FW_VERSION.WRONG
-            ElseIf (((t.RecBuffer(0) >= &H3300) AndAlso (t.RecBuffer(0) < &H3400))) Then
+            ElseIf (((t.RecBuffer(INFO_REGISTER.FIRMWARE) >= &H3300) AndAlso (t.RecBuffer(INFO_REGISTER.FIRMWARE) < &H3400))) Then
                 fw = FW_VERSION.ACT_WITHOUT_SMART
             Else
                 fw = FW_VERSION.ACT
@@ -130,7 +130,7 @@ Namespace Register
 
             Dim dstr, fvstr, fvstrReal As String
             Dim testchar As Char
-            dstr = CType(t.RecBuffer(0), System.UInt16).ToString("X4")
+            dstr = t.RecBuffer(INFO_REGISTER.FIRMWARE).ToString("X4")
             fvstr = ""
             For Each testchar In dstr
                 fvstr &= testchar & "."
@@ -138,7 +138,7 @@ Namespace Register
             _rwInfo.FirmwareVersion = fvstr.Substring(0, fvstr.Length - 1)
 
             'Firmware Version low
-            dstr = CType(t.RecBuffer(1), System.UInt16).ToString("X3")
+            dstr = t.RecBuffer(INFO_REGISTER.DEVICE_CODING).ToString("X3")
             _rwInfo.DeviceCoding = dstr
             ' If the last digit of register 1 is 1 or 2, the class becomes Rx64, even over ACT. In
             ' that case the smart block is not read.
@@ -150,37 +150,37 @@ Namespace Register
             RaiseEvent CheckFW(Me, New FWArgs(fw, (dstr = "500") OrElse (dstr = "501") OrElse (dstr = "502")))
 
             'Operating Time
-            fwM = CType(t.RecBuffer(2), UInteger) << 16
+            fwM = CType(t.RecBuffer(INFO_REGISTER.OPERATING_TIME_HIGH), UInteger) << 16
             ' Counters are sent high word first. Registers 2 and 3 holding 1 and 2 give 65538.
-            _rwInfo.OperatingTimeSinceReset = fwM + t.RecBuffer(3)
+            _rwInfo.OperatingTimeSinceReset = fwM + t.RecBuffer(INFO_REGISTER.OPERATING_TIME_LOW)
 
             'Tx Telegram Counter All IDs
-            fwM = CType(t.RecBuffer(4), UInteger) << 16
-            _rwInfo.TelegramCounterAllIDs = fwM + t.RecBuffer(5)
+            fwM = CType(t.RecBuffer(INFO_REGISTER.TELEGRAM_COUNTER_ALL_IDS_HIGH), UInteger) << 16
+            _rwInfo.TelegramCounterAllIDs = fwM + t.RecBuffer(INFO_REGISTER.TELEGRAM_COUNTER_ALL_IDS_LOW)
 
             'Tx Telegram Counter Stored IDs
-            fwM = CType(t.RecBuffer(6), UInteger) << 16
-            _rwInfo.TelegramCounterStoredIDs = fwM + t.RecBuffer(7)
+            fwM = CType(t.RecBuffer(INFO_REGISTER.TELEGRAM_COUNTER_ID_HIGH), UInteger) << 16
+            _rwInfo.TelegramCounterStoredIDs = fwM + t.RecBuffer(INFO_REGISTER.TELEGRAM_COUNTER_ID_LOW)
 
             'Base ID
-            fwM = (t.RecBuffer(8) << 8) + t.RecBuffer(9)
-            fwL = (t.RecBuffer(10) << 8) + t.RecBuffer(11)
+            fwM = (t.RecBuffer(INFO_REGISTER.BASE_ID_BYTE_3) << 8) + t.RecBuffer(INFO_REGISTER.BASE_ID_BYTE_2)
+            fwL = (t.RecBuffer(INFO_REGISTER.BASE_ID_BYTE_1) << 8) + t.RecBuffer(INFO_REGISTER.BASE_ID_BYTE_0)
             ' Registers 8 to 11 each hold one byte. &HFF, &H80, &H12, &H34 give &HFF801234.
             _rwInfo.BaseID = (fwM << 16) + fwL
 
             'Remaining Write Cycles
-            _rwInfo.RemainingWriteCycles = t.RecBuffer(12)
+            _rwInfo.RemainingWriteCycles = t.RecBuffer(INFO_REGISTER.REMAINING_WRITE_CYCLES_BASE_ID)
 
             'Repeater
-            Dim AllRep = From rep In _dtRepeater Where (rep.RepeaterNr = CType(t.RecBuffer(15), UShort))
+            Dim AllRep = From rep In _dtRepeater Where (rep.RepeaterNr = t.RecBuffer(INFO_REGISTER.REPEATER))
             ' If no repeater row matches register 15, RepeaterRow keeps its previous row.
             If AllRep.Count > 0 Then _rwInfo.RepeaterRow = AllRep(0)
 
-            _rwInfo.MinResponseTime = t.RecBuffer(16)
-            _rwInfo.ResetRXCoilNecessary = (t.RecBuffer(17) = 1)
+            _rwInfo.MinResponseTime = t.RecBuffer(INFO_REGISTER.MIN_RESPONSE_TIME)
+            _rwInfo.ResetRXCoilNecessary = (t.RecBuffer(INFO_REGISTER.RESET_RX_COIL_NEC) = 1)
 
-            _rwInfo.TxTelegramCounterAll = t.RecBuffer(18)
-            _rwInfo.TxTelegramCounterTrigg = t.RecBuffer(19)
+            _rwInfo.TxTelegramCounterAll = t.RecBuffer(INFO_REGISTER.Tx_TELEGRAM_COUNTER_ALL)
+            _rwInfo.TxTelegramCounterTrigg = t.RecBuffer(INFO_REGISTER.Tx_TELEGRAM_COUNTER_TRIG)
 
             ' Only ACT firmware reads the smart block, and there DataReady comes from
             ' InfoSmartResult. Each complete info read raises DataReady exactly once.
@@ -200,12 +200,12 @@ Namespace Register
             If t.RecBuffer.Count < 3 Then Exit Sub
 
             'ChipID
-            fwM = t.RecBuffer(0)
-            fwL = t.RecBuffer(1)
+            fwM = t.RecBuffer(INFO_SMARTACK_REGISTER.CHIP_ID_HIGH)
+            fwL = t.RecBuffer(INFO_SMARTACK_REGISTER.CHIP_ID_LOW)
             _rwInfo.ChipID = (fwM << 16) + fwL
 
             'Smart Ack Number Of Sensors
-            _rwInfo.SmartAckNumber = t.RecBuffer(2)
+            _rwInfo.SmartAckNumber = t.RecBuffer(INFO_SMARTACK_REGISTER.DEVICE_COUNTER)
 
             OnDataReady(Me, New DataArgs(0, Nothing, 0, Nothing, Nothing))
         End Sub
@@ -236,7 +236,7 @@ Namespace Register
             dev = _dictDevice(0)
             If dev Is Nothing Then Exit Sub
 
-            WriteTr = New ModbusScheduler.Transaction(ModbusScheduler.MB_COMMAND.WRITE_MULT_REGISTER, dev.slaveID, 0 + offset, Data.Length, Data, Nothing, Nothing)
+            WriteTr = New ModbusScheduler.Transaction(ModbusScheduler.MB_COMMAND.WRITE_MULT_REGISTER, dev.slaveID, start_info_reg + offset, Data.Length, Data, Nothing, Nothing)
         End Sub
 
         Private Sub GetWriteIDTransactions(ByVal Data As UShort())
@@ -248,8 +248,8 @@ Namespace Register
             dev = _dictDevice(0)
             If dev Is Nothing Then Exit Sub
 
-            WriteIDTr = New ModbusScheduler.Transaction(ModbusScheduler.MB_COMMAND.WRITE_MULT_REGISTER, dev.slaveID, 0 + regID, Data.Length, Data, Nothing, Nothing)
-            WritePswTr = New ModbusScheduler.Transaction(ModbusScheduler.MB_COMMAND.WRITE_MULT_REGISTER, dev.slaveID, 0 + pswAddrID, 2, myPsw, Nothing, Nothing)
+            WriteIDTr = New ModbusScheduler.Transaction(ModbusScheduler.MB_COMMAND.WRITE_MULT_REGISTER, dev.slaveID, start_info_reg + regID, Data.Length, Data, Nothing, Nothing)
+            WritePswTr = New ModbusScheduler.Transaction(ModbusScheduler.MB_COMMAND.WRITE_MULT_REGISTER, dev.slaveID, start_info_reg + pswAddrID, 2, myPsw, Nothing, Nothing)
 
         End Sub
     End Class

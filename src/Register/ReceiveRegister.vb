@@ -75,7 +75,7 @@ Namespace Register
             ' info registers 24 to 25, monitor coil 102, learn coil 2, smart learn coil 402, smart
             ' check coil 502 and delete coil 302.
             rec_reg_addr = start_rec_reg + (20 * CType(rwChan.ChanID - 1, UInt16))
-            info_rec_reg_addr = start_rec_info_reg + (2 * CType(rwChan.ChanID - 1, UInt16))
+            info_rec_reg_addr = start_rec_info_reg + (receive_info_reg_length * CType(rwChan.ChanID - 1, UInt16))
             mon_coil_addr = start_mon_coil + CType(rwChan.ChanID - 1, UInt16)
             learn_coil_addr = start_learn_coil + CType(rwChan.ChanID - 1, UInt16)
             learn_smart_coil_addr = start_learn_smart_coil + CType(rwChan.ChanID - 1, UInt16)
@@ -150,17 +150,17 @@ Namespace Register
             ' An empty func, type or org value is written as 0, and all values are parsed as hex.
             ' The layout matches what RecRegResult reads: 0 func, 1 type, 2 manufacturer, 3 and 4
             ' ID high and low word, and 7 org.
-            Data(0) = If(rwChan.SensorRow.ProfileRow.FuncByteRow.FuncByteValue = "", 0, Convert.ToUInt16(rwChan.SensorRow.ProfileRow.FuncByteRow.FuncByteValue, 16))
-            Data(1) = If(rwChan.SensorRow.ProfileRow.TypeByteValue = "", 0, Convert.ToUInt16(rwChan.SensorRow.ProfileRow.TypeByteValue, 16))
-            Data(2) = Convert.ToUInt16(rwChan.SensorRow.ManufacturerRow.ManuValue, 16)
-            Dim mand As UInt32
-            mand = Convert.ToUInt32(rwChan.SensorRow.EnOceanID, 16)
+            Data(RECEIVE_REG.FUNC) = If(rwChan.SensorRow.ProfileRow.FuncByteRow.FuncByteValue = "", 0, Convert.ToUInt16(rwChan.SensorRow.ProfileRow.FuncByteRow.FuncByteValue, 16))
+            Data(RECEIVE_REG.TYPE) = If(rwChan.SensorRow.ProfileRow.TypeByteValue = "", 0, Convert.ToUInt16(rwChan.SensorRow.ProfileRow.TypeByteValue, 16))
+            Data(RECEIVE_REG.MANUFACTURER) = Convert.ToUInt16(rwChan.SensorRow.ManufacturerRow.ManuValue, 16)
+            Dim enocID As UInt32
+            enocID = Convert.ToUInt32(rwChan.SensorRow.EnOceanID, 16)
             ' An EnOceanID of "0180A1B2" gives &H0180 and &HA1B2.
-            Data(3) = (mand >> 16) And (&HFFFFUL)
-            Data(4) = mand And (&HFFFFUL)
-            Data(5) = rwChan.ResponseChannel
-            Data(6) = 0
-            Data(7) = If(rwChan.SensorRow.ProfileRow.OrgByteRow.OrgByteValue = "", 0, Convert.ToUInt16(rwChan.SensorRow.ProfileRow.OrgByteRow.OrgByteValue, 16))
+            Data(RECEIVE_REG.ID_BYTE_2_3) = (enocID >> 16) And (&HFFFFUL)
+            Data(RECEIVE_REG.ID_BYTE_0_1) = enocID And (&HFFFFUL)
+            Data(RECEIVE_REG.RESPONSE_CHANNEL) = rwChan.ResponseChannel
+            Data(RECEIVE_REG.REC_TIME_BYTE_01) = 0
+            Data(RECEIVE_REG.ORG) = If(rwChan.SensorRow.ProfileRow.OrgByteRow.OrgByteValue = "", 0, Convert.ToUInt16(rwChan.SensorRow.ProfileRow.OrgByteRow.OrgByteValue, 16))
 
             Write(Data)
         End Sub
@@ -182,10 +182,10 @@ Namespace Register
         Private Sub RecRegResult(ByVal t As ModbusScheduler.Transaction)
             Dim inf As DataArgs
             Dim EEPOnly As Boolean
-            Dim mand As UInt32
-            Dim num As UInt16
+            Dim enocID As UInt32
+            Dim receivingTime As UInt16
             Dim notEquivalent As Boolean
-            Dim dbmM As Byte
+            Dim statusByte As Byte
 
             'User chooses same profile as in database -> set NotEquivalent to false
             notEquivalent = False
@@ -195,24 +195,24 @@ Namespace Register
             'ManuID
             Dim manu As String
             ' Three hex digits, which is the format ManuValue is compared in.
-            manu = t.RecBuffer(2).ToString("X3")
+            manu = t.RecBuffer(RECEIVE_REG.MANUFACTURER).ToString("X3")
 
-            mand = (CType(t.RecBuffer(3), UInt32) << 16) + t.RecBuffer(4)
+            enocID = (CType(t.RecBuffer(RECEIVE_REG.ID_BYTE_2_3), UInt32) << 16) + t.RecBuffer(RECEIVE_REG.ID_BYTE_0_1)
 
             '***OPTIONAL***
             'SubTel
-            rwChan.ResponseChannel = t.RecBuffer(5) And (&HFFUS)
+            rwChan.ResponseChannel = t.RecBuffer(RECEIVE_REG.RESPONSE_CHANNEL) And (&HFFUS)
 
             '***OPTIONAL***
             'Receiving Time
-            num = t.RecBuffer(6)
+            receivingTime = t.RecBuffer(RECEIVE_REG.REC_TIME_BYTE_01)
 
             'DBM
-            dbmM = CByte(t.RecBuffer(8) And (&HFFUS))
+            statusByte = CByte(t.RecBuffer(RECEIVE_REG.STATUS) And (&HFFUS))
 
             'EEP not existent test
             Dim orgstr As String
-            orgstr = t.RecBuffer(7).ToString("X2")
+            orgstr = t.RecBuffer(RECEIVE_REG.ORG).ToString("X2")
             ' An org byte of "00" means EEP only. The manufacturer row is left as it is, and
             ' NumberOfBytes becomes 0.
             EEPOnly = (orgstr = "00")
@@ -233,13 +233,13 @@ Namespace Register
 
             End If
 
-            rwChan.SensorRow.EnOceanID = mand.ToString("X8")
-            rwChan.SensorRow.ReceivingTime = num
-            rwChan.SensorRow.StatusByte = dbmM.ToString("X2")
-            rwChan.SensorRow.TelCount = t.RecBuffer(19)
+            rwChan.SensorRow.EnOceanID = enocID.ToString("X8")
+            rwChan.SensorRow.ReceivingTime = receivingTime
+            rwChan.SensorRow.StatusByte = statusByte.ToString("X2")
+            rwChan.SensorRow.TelCount = t.RecBuffer(RECEIVE_REG.TEL_COUNT)
 
             Dim info As SensorInfo.SensorInfo
-            info = New SensorInfo.SensorInfo(manu, mand, CType(num, UInt16), 0)
+            info = New SensorInfo.SensorInfo(manu, enocID, receivingTime, 0)
 
             'I-DSTR Objects
             Dim d As UInt16
@@ -252,7 +252,7 @@ Namespace Register
                 rwChan.SensorRow.NumberOfBytes = d
 
                 For i As Int32 = 0 To (d - 1)
-                    Data.Add((CType(t.RecBuffer(9 + i), UInt16)) And &HFFUS)
+                    Data.Add(t.RecBuffer(RECEIVE_REG.DB_0_01 + i) And &HFFUS)
                 Next
 
             Else
@@ -270,9 +270,9 @@ Namespace Register
 
                     For i As Int32 = 0 To NumByte - 1
                         If ((i Mod 2) = 1) Then
-                            Data.Add(((CType(t.RecBuffer(10 + (i \ 2)), UInt16)) >> 8) And &HFFUS)
+                            Data.Add((t.RecBuffer(10 + (i \ 2)) >> 8) And &HFFUS)
                         Else
-                            Data.Add((CType(t.RecBuffer(10 + (i \ 2)), UInt16)) And &HFFUS)
+                            Data.Add(t.RecBuffer(10 + (i \ 2)) And &HFFUS)
                         End If
                     Next
                 End If
@@ -280,8 +280,8 @@ Namespace Register
             End If
 
             Dim funcstr, typestr As String
-            funcstr = t.RecBuffer(0).ToString("X2")
-            typestr = t.RecBuffer(1).ToString("X2")
+            funcstr = t.RecBuffer(RECEIVE_REG.FUNC).ToString("X2")
+            typestr = t.RecBuffer(RECEIVE_REG.TYPE).ToString("X2")
 
             ' These are compared as two-digit upper-case hex strings, so stored profile values
             ' must use the same format or every telegram counts as not equivalent.
@@ -292,7 +292,7 @@ Namespace Register
             Dim pr As Profile
             pr = New Profile(orgstr, funcstr, typestr, notEquivalent, EEPOnly)
 
-            inf = New DataArgs(rwChan.ChanID, Data, dbmM, pr, info)
+            inf = New DataArgs(rwChan.ChanID, Data, statusByte, pr, info)
             OnDataReady(Me, inf)
         End Sub
 
@@ -303,9 +303,9 @@ Namespace Register
             Dim number As UInt16
             Dim myargs As RecInfoArgs
 
-            number = t.RecBuffer(0)
+            number = t.RecBuffer(RECEIVE_INFO_REG.NUMBER_AVAIL_TELEGRAMS)
             ' The register holds the level without its sign. 75 becomes -75.
-            RSSI = -CType(t.RecBuffer(1), Integer)
+            RSSI = -CType(t.RecBuffer(RECEIVE_INFO_REG.RSSI_LEVEL), Integer)
 
             myargs = New RecInfoArgs(number, RSSI)
 
@@ -378,7 +378,7 @@ Namespace Register
             If dev Is Nothing Then Exit Sub
 
             RecRegTr = New ModbusScheduler.Transaction(ModbusScheduler.MB_COMMAND.READ_REGISTERS, dev.slaveID, rec_reg_addr, 20, myBuf, _callbackGUI, AddressOf RecRegResult)
-            InfoRegTr = New ModbusScheduler.Transaction(ModbusScheduler.MB_COMMAND.READ_REGISTERS, dev.slaveID, info_rec_reg_addr, 2, myBuf, _callbackGUI, AddressOf InfoRecRegResult)
+            InfoRegTr = New ModbusScheduler.Transaction(ModbusScheduler.MB_COMMAND.READ_REGISTERS, dev.slaveID, info_rec_reg_addr, receive_info_reg_length, myBuf, _callbackGUI, AddressOf InfoRecRegResult)
         End Sub
 
         Private Sub GetWriteTransaction(ByVal Data As UShort())

@@ -30,7 +30,7 @@ Namespace Register
             ' block starts at 1000 + 20*2 = 1040.
             send_reg_addr = start_send_reg + 20 * CUShort(rwChan.ChanID - 1)
             ' Data writes start two registers into the block, so ChanID 3 writes from 1042.
-            send_start_addr = send_reg_addr + 2
+            send_start_addr = send_reg_addr + SEND_REG.LEARN_CHANNEL
             ' There is one coil per channel. ChanID 3 uses coil 202.
             write_coil_addr = start_send_coil + CUShort(rwChan.ChanID - 1)
 
@@ -93,7 +93,7 @@ Namespace Register
             ' Add this to the scheduler
 
             Dim Data(5) As UShort
-            Dim hex As Integer
+            Dim funchex As Integer
             Dim manu_hex As UShort
             Dim nmb As UShort
             Dim typehex As Integer
@@ -106,7 +106,7 @@ Namespace Register
                 Case "A5"
                     nmb = 6
                     manu_hex = Convert.ToUInt16(rwChan.SimulSensorRow.ManufacturerRow.ManuValue, 16)
-                    hex = Convert.ToByte(prof.FuncByteRow.FuncByteValue, 16)
+                    funchex = Convert.ToByte(prof.FuncByteRow.FuncByteValue, 16)
                     typehex = Convert.ToByte(prof.TypeByteValue, 16)
                     Data(0) = Convert.ToUInt16(prof.OrgByteRow.OrgByteValue, 16)
                     Data(1) = 0
@@ -115,7 +115,7 @@ Namespace Register
                     Data(3) = manu_hex And &HFF
                     Data(4) = (((typehex << 3) And &HFF) Or ((manu_hex >> 8) And &H7))
 
-                    Data(5) = (((hex << 2) And &HFF) Or ((typehex >> 5) And &H3))
+                    Data(5) = (((funchex << 2) And &HFF) Or ((typehex >> 5) And &H3))
                 Case "D5"
                     nmb = 3
                     Data(0) = Convert.ToUInt16(prof.OrgByteRow.OrgByteValue, 16)
@@ -140,10 +140,10 @@ Namespace Register
 
             ' The ID is built from two registers, high word first. For 0180 and 1234 it becomes
             ' "01801234".
-            Me.rwChan.SimulSensorRow.EnOceanID = (CUInt(CUInt(t.RecBuffer(0)) << 16) + t.RecBuffer(1)).ToString("X8")
+            Me.rwChan.SimulSensorRow.EnOceanID = ((CUInt(t.RecBuffer(SEND_REG.ID_BYTE_2_3)) << 16) + t.RecBuffer(SEND_REG.ID_BYTE_0_1)).ToString("X8")
 
-            Me.rwChan.SimulSensorRow.TelCountAll = t.RecBuffer(18)
-            Me.rwChan.SimulSensorRow.TelCountTrig = t.RecBuffer(19)
+            Me.rwChan.SimulSensorRow.TelCountAll = t.RecBuffer(SEND_REG.TEL_COUNT)
+            Me.rwChan.SimulSensorRow.TelCountTrig = t.RecBuffer(SEND_REG.TEL_COUNT_TRIG)
 
             ' The event carries only ChanID, so handlers must accept Nothing for the profile and
             ' sensor info.
