@@ -59,17 +59,17 @@ Partial Public Class frmMain
 
             ' These offsets are relative to send_reg_addr and are shown in decimal and hex. With
             ' startAddr=100 the first label reads "100 - 101" and "0x64 - 0x65".
-            addr1 = startAddr + 0
-            addr2 = startAddr + 1
+            addr1 = startAddr + Register.SEND_REG.ID_BYTE_2_3
+            addr2 = startAddr + Register.SEND_REG.ID_BYTE_0_1
             lblRegEnSend.Text = addr1.ToString() + " - " + addr2.ToString() + Environment.NewLine + "0x" + addr1.ToString("X") + " - 0x" + addr2.ToString("X")
 
-            addr1 = startAddr + 4
+            addr1 = startAddr + Register.SEND_REG.STATUS
             lblRegStSend.Text = addr1.ToString() + Environment.NewLine + "0x" + addr1.ToString("X")
 
-            addr1 = startAddr + 18
+            addr1 = startAddr + Register.SEND_REG.TEL_COUNT
             lblRegCountSend.Text = addr1.ToString() + Environment.NewLine + "0x" + addr1.ToString("X")
 
-            addr1 = startAddr + 19
+            addr1 = startAddr + Register.SEND_REG.TEL_COUNT_TRIG
             lblRegCTrigSend.Text = addr1.ToString() + Environment.NewLine + "0x" + addr1.ToString("X")
 
             ' One read-only box is created per data byte. lstSendTB keeps the same order as the
@@ -95,7 +95,7 @@ Partial Public Class frmMain
 
             '"8.8 Sending"
             '"4.2.7 Calculating CheckSum"
-            addr1 = startAddr + 5
+            addr1 = startAddr + Register.SEND_REG.DB_0
             ' The data registers start at startAddr+5. F6 and D5 use only that register, A5 uses a
             ' fixed range from it, and every other profile starts one register later.
             Select Case rwChan.SimulSensorRow.ProfileRow.OrgByteRow.OrgByteValue
@@ -160,18 +160,18 @@ Partial Public Class frmMain
             Dim addr1 As UInt16
             Dim addr2 As UInt16
 
-            addr1 = startAddr + 1
+            addr1 = startAddr + Register.ACT_INFO_REG.RSSI_LEVEL
             lblRegRSSIAct.Text = addr1.ToString() + Environment.NewLine + "0x" + addr1.ToString("X")
 
             startAddr = lstActChnData(rwChan.ChanID - 1).Register.act_reg_addr
-            addr1 = startAddr + 3
+            addr1 = startAddr + Register.ACTUATOR_REG.MANUFACTURER
             lblRegManAct.Text = addr1.ToString() + Environment.NewLine + "0x" + addr1.ToString("X")
 
-            addr1 = startAddr + 4
-            addr2 = startAddr + 5
+            addr1 = startAddr + Register.ACTUATOR_REG.ID_BYTE_2_3
+            addr2 = startAddr + Register.ACTUATOR_REG.ID_BYTE_0_1
             lblRegEnAct.Text = addr1.ToString() + " - " + addr2.ToString() + Environment.NewLine + "0x" + addr1.ToString("X") + " - 0x" + addr2.ToString("X")
 
-            addr1 = startAddr + 6
+            addr1 = startAddr + Register.ACTUATOR_REG.REC_TIME_BYTE_01
             lblRegRecTAct.Text = addr1.ToString() + Environment.NewLine + "0x" + addr1.ToString("X")
 
             BindingSourceX.FilterX(OrgByteBindingSource, "OrgByteID=?", rwChan.TransceiverRow.ProfileRow.ORGByteID)

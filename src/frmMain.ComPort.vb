@@ -257,56 +257,56 @@ Partial Public Class frmMain
         splAct.Panel2.Visible = False
 
         'Steuerung aktivieren
-        Dim BaseAddr As UShort = 0
+        Dim BaseAddr As UShort = Register.InfoRegister.start_info_reg
         Dim RegStartAddr As UShort
 
         ' The common registers sit at fixed offsets from 0 and are not listed in address order.
-        RegStartAddr = BaseAddr + 0
+        RegStartAddr = BaseAddr + Register.INFO_REGISTER.FIRMWARE
         lblRegFWCom.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 1
+        RegStartAddr = BaseAddr + Register.INFO_REGISTER.DEVICE_CODING
         lblRegDevCom.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
         Dim RegEndAddr As UShort
 
-        RegStartAddr = BaseAddr + 8
-        RegEndAddr = BaseAddr + 11
+        RegStartAddr = BaseAddr + Register.INFO_REGISTER.BASE_ID_BYTE_3
+        RegEndAddr = BaseAddr + Register.INFO_REGISTER.BASE_ID_BYTE_0
         lblRegEnOcCom.Text = RegStartAddr.ToString & " - " & RegEndAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X") & " - 0x" & RegEndAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 2
-        RegEndAddr = BaseAddr + 3
+        RegStartAddr = BaseAddr + Register.INFO_REGISTER.OPERATING_TIME_HIGH
+        RegEndAddr = BaseAddr + Register.INFO_REGISTER.OPERATING_TIME_LOW
         lblRegOpCom.Text = RegStartAddr.ToString & " - " & RegEndAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X") & " - 0x" & RegEndAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 4
-        RegEndAddr = BaseAddr + 5
+        RegStartAddr = BaseAddr + Register.INFO_REGISTER.TELEGRAM_COUNTER_ALL_IDS_HIGH
+        RegEndAddr = BaseAddr + Register.INFO_REGISTER.TELEGRAM_COUNTER_ALL_IDS_LOW
         lblRegRxCom.Text = RegStartAddr.ToString & " - " & RegEndAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X") & " - 0x" & RegEndAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 6
-        RegEndAddr = BaseAddr + 7
+        RegStartAddr = BaseAddr + Register.INFO_REGISTER.TELEGRAM_COUNTER_ID_HIGH
+        RegEndAddr = BaseAddr + Register.INFO_REGISTER.TELEGRAM_COUNTER_ID_LOW
         lblRegRxStCom.Text = RegStartAddr.ToString & " - " & RegEndAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X") & " - 0x" & RegEndAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 15
+        RegStartAddr = BaseAddr + Register.INFO_REGISTER.REPEATER
         lblRegRepCom.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 17
+        RegStartAddr = BaseAddr + Register.INFO_REGISTER.RESET_RX_COIL_NEC
         lblRegResCom.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 16
+        RegStartAddr = BaseAddr + Register.INFO_REGISTER.MIN_RESPONSE_TIME
         lblRegMinCom.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 18
+        RegStartAddr = BaseAddr + Register.INFO_REGISTER.Tx_TELEGRAM_COUNTER_ALL
         lblRegTxCom.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 19
+        RegStartAddr = BaseAddr + Register.INFO_REGISTER.Tx_TELEGRAM_COUNTER_TRIG
         lblRegTxTrigCom.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
         ' The second common block starts at 150. For example, 150 is shown as "150" over "0x96".
-        BaseAddr = 150
+        BaseAddr = Register.InfoRegister.start_info_smart_reg
 
-        RegStartAddr = BaseAddr + 0
+        RegStartAddr = BaseAddr + Register.INFO_SMARTACK_REGISTER.CHIP_ID_HIGH
         lblRegChipID.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 2
+        RegStartAddr = BaseAddr + Register.INFO_SMARTACK_REGISTER.DEVICE_COUNTER
         lblRegSmartAckNumber.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
         tlpInfo.Visible = True
@@ -527,28 +527,28 @@ Partial Public Class frmMain
         Dim BaseAddr As UShort = lstRecChnData(rwChan.ChanID - 1).Register.info_rec_reg_addr
         Dim RegStartAddr, RegEndAddr As UShort
 
-        RegStartAddr = BaseAddr + 0
+        RegStartAddr = BaseAddr + Register.RECEIVE_INFO_REG.NUMBER_AVAIL_TELEGRAMS
         lblRegNmbRec.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 1
+        RegStartAddr = BaseAddr + Register.RECEIVE_INFO_REG.RSSI_LEVEL
         lblRegRSSIRec.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
         BaseAddr = lstRecChnData(rwChan.ChanID - 1).Register.rec_reg_addr
 
-        RegStartAddr = BaseAddr + 2
+        RegStartAddr = BaseAddr + Register.RECEIVE_REG.MANUFACTURER
         lblRegManRec.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 3
-        RegEndAddr = BaseAddr + 4
+        RegStartAddr = BaseAddr + Register.RECEIVE_REG.ID_BYTE_2_3
+        RegEndAddr = BaseAddr + Register.RECEIVE_REG.ID_BYTE_0_1
         lblRegEnRec.Text = RegStartAddr.ToString & " - " & RegEndAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X") & " - 0x" & RegEndAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 6
+        RegStartAddr = BaseAddr + Register.RECEIVE_REG.REC_TIME_BYTE_01
         lblRegTimeRec.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 8
+        RegStartAddr = BaseAddr + Register.RECEIVE_REG.STATUS
         lblRegStRec.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
-        RegStartAddr = BaseAddr + 19
+        RegStartAddr = BaseAddr + Register.RECEIVE_REG.TEL_COUNT
         lblRegTelRec.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
 
         ' The byte boxes are rebuilt on every call, one read-only box per data byte.
@@ -569,7 +569,7 @@ Partial Public Class frmMain
 
         Next
 
-        RegStartAddr = BaseAddr + 9
+        RegStartAddr = BaseAddr + Register.RECEIVE_REG.DB_0_01
         Select Case rwChan.SensorRow.ProfileRow.OrgByteRow.OrgByteValue
             Case "F6", "D5"  ' Data on 1 Byte
                 lblRegDtR.Text = RegStartAddr.ToString & Environment.NewLine & "0x" & RegStartAddr.ToString("X")
