@@ -111,7 +111,7 @@ Namespace Register
             ' row keeps its previous values.
             If t.RecBuffer.Count < 20 Then Exit Sub
 
-            Dim fwM, fwL As UInteger
+            Dim high, low As UInteger
 
             ' Register 0 decides the firmware class: 7 or less is OLD, below &H3300 is WRONG,
             ' &H3300 to &H33FF is ACT_WITHOUT_SMART, and anything higher is ACT.
@@ -150,23 +150,23 @@ Namespace Register
             RaiseEvent CheckFW(Me, New FWArgs(fw, (dstr = "500") OrElse (dstr = "501") OrElse (dstr = "502")))
 
             'Operating Time
-            fwM = CType(t.RecBuffer(INFO_REGISTER.OPERATING_TIME_HIGH), UInteger) << 16
+            high = CType(t.RecBuffer(INFO_REGISTER.OPERATING_TIME_HIGH), UInteger) << 16
             ' Counters are sent high word first. Registers 2 and 3 holding 1 and 2 give 65538.
-            _rwInfo.OperatingTimeSinceReset = fwM + t.RecBuffer(INFO_REGISTER.OPERATING_TIME_LOW)
+            _rwInfo.OperatingTimeSinceReset = high + t.RecBuffer(INFO_REGISTER.OPERATING_TIME_LOW)
 
             'Tx Telegram Counter All IDs
-            fwM = CType(t.RecBuffer(INFO_REGISTER.TELEGRAM_COUNTER_ALL_IDS_HIGH), UInteger) << 16
-            _rwInfo.TelegramCounterAllIDs = fwM + t.RecBuffer(INFO_REGISTER.TELEGRAM_COUNTER_ALL_IDS_LOW)
+            high = CType(t.RecBuffer(INFO_REGISTER.TELEGRAM_COUNTER_ALL_IDS_HIGH), UInteger) << 16
+            _rwInfo.TelegramCounterAllIDs = high + t.RecBuffer(INFO_REGISTER.TELEGRAM_COUNTER_ALL_IDS_LOW)
 
             'Tx Telegram Counter Stored IDs
-            fwM = CType(t.RecBuffer(INFO_REGISTER.TELEGRAM_COUNTER_ID_HIGH), UInteger) << 16
-            _rwInfo.TelegramCounterStoredIDs = fwM + t.RecBuffer(INFO_REGISTER.TELEGRAM_COUNTER_ID_LOW)
+            high = CType(t.RecBuffer(INFO_REGISTER.TELEGRAM_COUNTER_ID_HIGH), UInteger) << 16
+            _rwInfo.TelegramCounterStoredIDs = high + t.RecBuffer(INFO_REGISTER.TELEGRAM_COUNTER_ID_LOW)
 
             'Base ID
-            fwM = (t.RecBuffer(INFO_REGISTER.BASE_ID_BYTE_3) << 8) + t.RecBuffer(INFO_REGISTER.BASE_ID_BYTE_2)
-            fwL = (t.RecBuffer(INFO_REGISTER.BASE_ID_BYTE_1) << 8) + t.RecBuffer(INFO_REGISTER.BASE_ID_BYTE_0)
+            high = (t.RecBuffer(INFO_REGISTER.BASE_ID_BYTE_3) << 8) + t.RecBuffer(INFO_REGISTER.BASE_ID_BYTE_2)
+            low = (t.RecBuffer(INFO_REGISTER.BASE_ID_BYTE_1) << 8) + t.RecBuffer(INFO_REGISTER.BASE_ID_BYTE_0)
             ' Registers 8 to 11 each hold one byte. &HFF, &H80, &H12, &H34 give &HFF801234.
-            _rwInfo.BaseID = (fwM << 16) + fwL
+            _rwInfo.BaseID = (high << 16) + low
 
             'Remaining Write Cycles
             _rwInfo.RemainingWriteCycles = t.RecBuffer(INFO_REGISTER.REMAINING_WRITE_CYCLES_BASE_ID)
@@ -193,16 +193,16 @@ Namespace Register
         End Sub
 
         Private Sub InfoSmartResult(ByVal t As ModbusScheduler.Transaction)
-            Dim fwM, fwL As UInteger
+            Dim high, low As UInteger
 
             ' A short reply leaves ChipID and SmartAckNumber unchanged, and DataReady is not
             ' raised for this read.
             If t.RecBuffer.Count < 3 Then Exit Sub
 
             'ChipID
-            fwM = t.RecBuffer(INFO_SMARTACK_REGISTER.CHIP_ID_HIGH)
-            fwL = t.RecBuffer(INFO_SMARTACK_REGISTER.CHIP_ID_LOW)
-            _rwInfo.ChipID = (fwM << 16) + fwL
+            high = t.RecBuffer(INFO_SMARTACK_REGISTER.CHIP_ID_HIGH)
+            low = t.RecBuffer(INFO_SMARTACK_REGISTER.CHIP_ID_LOW)
+            _rwInfo.ChipID = (high << 16) + low
 
             'Smart Ack Number Of Sensors
             _rwInfo.SmartAckNumber = t.RecBuffer(INFO_SMARTACK_REGISTER.DEVICE_COUNTER)
