@@ -277,8 +277,8 @@ Module Program
     Private Sub CoilWritten(coil As Integer, value As Boolean)
         If coil < ReceiveChannels Then
             Learn(coil, value, AddressOf FillReceive, coil + 1)
-        ElseIf coil < 32 + ActuatorChannels Then
-            Learn(coil, value, AddressOf FillActuator, coil - 31)
+        ElseIf coil < ReceiveChannels + ActuatorChannels Then
+            Learn(coil, value, AddressOf FillActuator, coil - ReceiveChannels + 1)
         ElseIf coil >= 200 AndAlso coil < 200 + SendChannels AndAlso value Then
             coils(coil) = False
             Dim b = SendBlock + 20 * (coil - 200)
