@@ -10,7 +10,7 @@ Imports System.Diagnostics.CodeAnalysis
 Partial Public Class frmMain
   Inherits System.Windows.Forms.Form
 
-#Region " Variabless "
+#Region " Variables "
 
   'Dts
 
