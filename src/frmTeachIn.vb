@@ -58,16 +58,10 @@ Partial Public Class frmTeachIn
     End Sub
 
     Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
-        If (base.IsHexString(tbEnID.Text)) Then
-
-            ' An ID too large for 64 bits is rejected, before DialogResult is set.
-            Dim value As UInt64
-            Try
-                value = Convert.ToUInt64(tbEnID.Text, 16)
-            Catch ex As OverflowException
-                MessageBox.Show("False ID")
-                Exit Sub
-            End Try
+        ' An ID too large for 64 bits does not parse and is refused like any other false ID,
+        ' before DialogResult is set.
+        Dim value As UInt64
+        If base.IsHexString(tbEnID.Text) AndAlso UInt64.TryParse(tbEnID.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, value) Then
 
             ' The text is stored as typed, so leading zeros and letter case are kept.
             EnOceanID = tbEnID.Text
