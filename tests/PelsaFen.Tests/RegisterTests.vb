@@ -271,6 +271,9 @@ Public Class RegisterTests
 
         SendReg(2, 7).Send(New List(Of Byte) From {&H11, &H22, &H33})
         Assert.Equal(New UShort() {3, &HD2, &H30, 3, &H2211, &H33}, Regs(1020 + 2, 6))
+        ' One byte still gets its count slot.
+        SendReg(6, 7).Send(New List(Of Byte) From {&H44})
+        Assert.Equal(New UShort() {3, &HD2, &H30, 1, &H44}, Regs(1100 + 2, 5))
     End Sub
 
     <Fact>
